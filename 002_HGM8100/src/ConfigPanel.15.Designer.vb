@@ -1,0 +1,67 @@
+Partial Class ConfigPanel
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Label396 As System.Windows.Forms.Label
+    Friend WithEvents Label397 As System.Windows.Forms.Label
+    Friend WithEvents Label399 As System.Windows.Forms.Label
+    Friend WithEvents Label387 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar86 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar85 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar84 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label389 As System.Windows.Forms.Label
+    Friend WithEvents Label401 As System.Windows.Forms.Label
+    Friend WithEvents Label402 As System.Windows.Forms.Label
+    Friend WithEvents Label403 As System.Windows.Forms.Label
+    Friend WithEvents Label404 As System.Windows.Forms.Label
+    Friend WithEvents Label405 As System.Windows.Forms.Label
+    Friend WithEvents Label406 As System.Windows.Forms.Label
+    Friend WithEvents TabPage55 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Label407 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown94 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown93 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown92 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label408 As System.Windows.Forms.Label
+    Friend WithEvents Label409 As System.Windows.Forms.Label
+    Friend WithEvents Label410 As System.Windows.Forms.Label
+    Friend WithEvents Label411 As System.Windows.Forms.Label
+    Friend WithEvents Label412 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents TrackBar91 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar90 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label413 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar89 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label414 As System.Windows.Forms.Label
+    Friend WithEvents Label415 As System.Windows.Forms.Label
+    Friend WithEvents Label416 As System.Windows.Forms.Label
+    Friend WithEvents Label417 As System.Windows.Forms.Label
+    Friend WithEvents Label418 As System.Windows.Forms.Label
+    Friend WithEvents Label419 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents NumericUpDown96 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown95 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label421 As System.Windows.Forms.Label
+    Friend WithEvents Label422 As System.Windows.Forms.Label
+    Friend WithEvents Label423 As System.Windows.Forms.Label
+    Friend WithEvents Label424 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents TrackBar93 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label426 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar92 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents Label430 As System.Windows.Forms.Label
+    Friend WithEvents Label431 As System.Windows.Forms.Label
+    Friend WithEvents Label432 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox32 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox34 As System.Windows.Forms.CheckBox
+    Friend WithEvents TrackBar98 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar97 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar96 As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDown98 As System.Windows.Forms.NumericUpDown
+
+End Class
