@@ -178,6 +178,20 @@ namespace AxWatchDisplay
             }
         }
 
+        /// <summary>
+        /// Where ActiveX can't be hosted (no COM), the gauge stays windowless.
+        /// </summary>
+        protected override void CreateHandle()
+        {
+            try
+            {
+                base.CreateHandle();
+            }
+            catch (System.NotSupportedException)
+            {
+            }
+        }
+
         protected override void AttachInterfaces()
         {
             try

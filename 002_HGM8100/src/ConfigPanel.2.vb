@@ -1,4 +1,4 @@
-Imports Interop.DxVBLib
+Imports DxVBLib
 Imports System.EventArgs
 Partial Public Class ConfigPanel
 

@@ -425,7 +425,7 @@ Partial Public Class ConfigPanel
         ComboBox119.Visible = True
         ' The panel is put back at its default position first. Type 2 then moves it up to the
         ' hidden label's row to close the gap.
-        Panel43.Location = New Point(1, 76)
+        Panel43.Location = New System.Drawing.Point(1, 76)
         Select Case Me.ComboBox118.SelectedIndex
             Case 0
                 Label713.Text = "开机时刻(日)"
@@ -455,7 +455,7 @@ Partial Public Class ConfigPanel
         ComboBox123.Visible = True
         ComboBox123.Items.Clear()
 
-        Panel45.Location = New Point(2, 51)
+        Panel45.Location = New System.Drawing.Point(2, 51)
         Select Case Me.ComboBox122.SelectedIndex
             Case 0
                 Label722.Text = "开机时刻(日)"

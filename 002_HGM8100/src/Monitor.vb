@@ -1,6 +1,6 @@
 Imports System.Windows.Forms.Timer
 Imports HGM8100.GlobeDefine.ComConstantDefine
-Imports Interop.WatchDisplay
+Imports WatchDisplay
 Imports System.Threading
 
 

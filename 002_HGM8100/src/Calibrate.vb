@@ -1,0 +1,3 @@
+Public Class Calibrate
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ELEMonitor
+
+End Class

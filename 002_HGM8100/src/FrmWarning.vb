@@ -1,0 +1,3 @@
+Public Class FrmWarning
+
+End Class

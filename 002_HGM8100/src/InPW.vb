@@ -1,0 +1,3 @@
+Public Class InPW
+
+End Class

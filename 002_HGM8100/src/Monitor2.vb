@@ -1,0 +1,3 @@
+Public Class Monitor2
+
+End Class
