@@ -107,6 +107,10 @@ Partial Public Class Frm_Main
       Label3.Text = Format$(RealTimeData(151), "#####00:") + Format$(RealTimeData(152), "00:") + Format$(RealTimeData(153), "00")
    End Sub
 
+   Private Sub SubDispData()    '显示数据子程序
+
+   End Sub
+
 #End Region
    Private Sub GetDisplayModule()
       ddSet = dxSet.DirectDrawCreate("")     '显示设置句柄
@@ -365,6 +369,14 @@ Partial Public Class Frm_Main
 
    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
       DBSelect("select * from DataReport order by 记录编号")
+   End Sub
+
+   Private Sub add_State_Record()
+
+   End Sub
+
+   Private Sub DBSelect(ByVal sql As String)
+
    End Sub
 
 #End Region

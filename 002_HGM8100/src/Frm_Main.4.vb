@@ -407,4 +407,8 @@ Partial Public Class Frm_Main
 
 #End Region
 
+    Public Sub ReadLog()
+
+    End Sub
+
 End Class

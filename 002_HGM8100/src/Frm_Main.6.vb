@@ -25,20 +25,4 @@ Partial Public Class Frm_Main
     Friend Sub select_MenuItem(ByVal num As ConType)
 
     End Sub
-
-    Public Sub ReadLog()
-
-    End Sub
-
-    Private Sub SubDispData()    '显示数据子程序
-
-    End Sub
-
-    Private Sub add_State_Record()
-
-    End Sub
-
-    Private Sub DBSelect(ByVal sql As String)
-
-    End Sub
 End Class

@@ -1,0 +1,55 @@
+' 测试辅助：程序启动目录的准备，以及在伪终端上运行的替身控制器（stubs/Controller/start.sh）
+Friend Module TestSupport
+
+    Friend ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
+
+    ' 测试宿主的启动目录即程序读写 Init.ini、Config.ini、fonts.h 的目录
+    Friend Sub PrepareStartupPath(ByVal initIni As String)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fonts.h"), Path.Combine(Application.StartupPath, "fonts.h"), True)
+        File.Delete(Path.Combine(Application.StartupPath, "Config.ini"))
+        File.WriteAllText(Path.Combine(Application.StartupPath, "Init.ini"), initIni)
+    End Sub
+
+    ' 启动程序（不显示窗体）并连到替身控制器，轮询到读出实时数据
+    Friend Sub Connect(ByVal ctl As StandInController)
+        PrepareStartupPath("模块=" & ctl.Model & vbCrLf & "语言=0" & vbCrLf & "端口=" & ctl.Port & vbCrLf)
+        ReadInitValue()
+        Work()
+        ConfigS.Comb_COM.Items.Clear()
+        ConfigS.Comb_COM.Items.Add(ctl.Port)
+        ConfigS.Comb_COM.SelectedItem = ctl.Port
+        Com_Err = False
+        ComData_Err = False
+        WorkNum = 0
+        For i As Integer = 1 To 3
+            HGM_Main()
+        Next
+    End Sub
+
+    Friend Class StandInController
+        Implements IDisposable
+
+        Public ReadOnly Port As String
+        Public ReadOnly Model As String
+        Private ReadOnly Proc As Process
+
+        Public Sub New(Optional ByVal model As String = "HGM8150")
+            Me.Model = model
+            Port = "/dev/ttyUSB" & (100 + Process.GetCurrentProcess.Id Mod 900)
+            Dim info As New ProcessStartInfo("sh", Path.Combine(RepoRoot, "stubs", "Controller", "start.sh") & " --model " & model.Substring(3))
+            info.UseShellExecute = False
+            info.EnvironmentVariables("PORT") = Port
+            Proc = Process.Start(info)
+            For i As Integer = 1 To 100
+                If File.Exists(Port) Then Exit For
+                Threading.Thread.Sleep(50)
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If COM.IsOpen Then COM.Close()
+            Process.Start("kill", "-TERM " & Proc.Id).WaitForExit()
+            Proc.WaitForExit()
+        End Sub
+    End Class
+End Module
