@@ -43,7 +43,13 @@ Module MainWork
                         Exit Select
                     End If
                 Else
-                    Define.WorkNum = 0    '设置0这就停下来不干了
+                    ' 打开失败过的口每轮静默重开一次（不再弹框），开了就清 Com_Err，下一轮照常连接
+                    Try
+                        COM.Open()
+                        Define.Com_Err = False
+                    Catch ex As Exception
+                    End Try
+                    Define.WorkNum = 0
                 End If
 
                 Frm_Main.ProgressBar1.Visible = False
