@@ -32,7 +32,7 @@ Public Class ProtocolTests
 
     Private Sub ClosePtyPair(ByVal p As Process, ByVal dev As IO.Ports.SerialPort)
         COM.Close() : dev.Close()
-        p.Kill() : p.WaitForExit()
+        Process.Start("kill", "-TERM " & p.Id).WaitForExit() : p.WaitForExit()
     End Sub
 
     <Fact>
