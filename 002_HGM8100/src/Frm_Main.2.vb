@@ -40,85 +40,95 @@ Partial Public Class Frm_Main
 
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
         Dim openFileDialog1 As OpenFileDialog = New OpenFileDialog()
-        Dim Que As UInt16 = 0
-        Dim str_package As String = ""
-        Dim str As String = ""
-        Dim Str_ver As String = ""
         With openFileDialog1
             .Filter = "config.hgm|*.hgm"
             .InitialDirectory = System.IO.Directory.GetCurrentDirectory
         End With
         If openFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim fn As String = openFileDialog1.FileName
-            Dim intFlie As Integer = FreeFile()
+            If LoadHgm(openFileDialog1.FileName) = False Then
+                MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' 打开配置文件装入IndataConfig；文件的型号不是六种之一时不装入，返回False。
+    ''' </summary>
+    Friend Function LoadHgm(ByVal fn As String) As Boolean
+        Dim Que As UInt16 = 0
+        Dim str_package As String = ""
+        Dim str As String = ""
+        Dim Str_ver As String = ""
+        Dim intFlie As Integer = FreeFile()
+        FileOpen(intFlie, fn, OpenMode.Input)
+        ' First pass reads one entry only, since Que is 1 after it: the model line, or the
+        ' line after a leading "Ver" line.
+        While EOF(intFlie) = False
+            If Que > 0 Then Exit While
+            Input(intFlie, str_package) '读数据，一次读一行
+            Str_ver = Mid(str_package, 1, 3)
+            If Str_ver = "Ver" Then
+                Input(intFlie, str_package)
+            Else
+                Str_ver = ""
+            End If
+            ' IndexOf gives -1 when there is no "=", so -1 + 1 = 0 keeps the whole line.
+            str_package = str_package.Substring(str_package.IndexOf("=") + 1)
+
+            str = str_package
+            Que = Que + 1
+
+        End While
+        FileClose(intFlie)
+
+
+        ' Only these six model names are accepted; any other text shows the file-type message
+        ' and nothing is loaded.
+        If ((str = GetConName(ConType.HGM8150)) Or (str = GetConName(ConType.HGM8130)) Or (str = GetConName(ConType.HGM8110A)) Or (str = GetConName(ConType.HGM8110B)) Or (str = GetConName(ConType.HGM8120A)) Or (str = GetConName(ConType.HGM8120B))) Then
+            ControlType = CType([Enum].Parse(GetType(ConType), str), ConType)
+            InitValue(0) = str
+            ' Second pass reopens the file and skips the model line, and the "Ver" line when
+            ' the first pass found one, so values start at index 0.
+            intFlie = FreeFile()
             FileOpen(intFlie, fn, OpenMode.Input)
-            ' First pass reads one entry only, since Que is 1 after it: the model line, or the
-            ' line after a leading "Ver" line.
+            Input(intFlie, str_package) '读数据，一次读一行
+            If Str_ver <> "" Then Input(intFlie, str_package)
+            Que = 0
+            'while 循环1
             While EOF(intFlie) = False
-                If Que > 0 Then Exit While
+                ' Reading stops at the end of IndataConfig or end of file, whichever comes
+                ' first; a shorter file leaves the remaining entries as they were.
+                If Que > IndataConfig.Length - 1 Then Exit While
                 Input(intFlie, str_package) '读数据，一次读一行
-                Str_ver = str_package.Substring(0, 3)
-                If Str_ver = "Ver" Then
-                    Input(intFlie, str_package)
-                Else
-                    Str_ver = ""
-                End If
-                ' IndexOf gives -1 when there is no "=", so -1 + 1 = 0 keeps the whole line.
                 str_package = str_package.Substring(str_package.IndexOf("=") + 1)
 
-                str = str_package
+                ' CInt accepts the signed text the save routine writes for indices 194 to 420.
+                IndataConfig(Que) = Cuint16(CInt(str_package))
                 Que = Que + 1
 
             End While
             FileClose(intFlie)
 
-
-            ' Only these six model names are accepted; any other text shows the file-type message
-            ' and nothing is loaded.
-            If ((str = GetConName(ConType.HGM8150)) Or (str = GetConName(ConType.HGM8130)) Or (str = GetConName(ConType.HGM8110A)) Or (str = GetConName(ConType.HGM8110B)) Or (str = GetConName(ConType.HGM8120A)) Or (str = GetConName(ConType.HGM8120B))) Then
-                ControlType = CType([Enum].Parse(GetType(ConType), str), ConType)
-                InitValue(0) = str
-                ' Second pass reopens the file and skips the model line, and the "Ver" line when
-                ' the first pass found one, so values start at index 0.
-                intFlie = FreeFile()
-                FileOpen(intFlie, fn, OpenMode.Input)
-                Input(intFlie, str_package) '读数据，一次读一行
-                If Str_ver <> "" Then Input(intFlie, str_package)
-                Que = 0
-                'while 循环1
-                While EOF(intFlie) = False
-                    ' Reading stops at the end of IndataConfig or end of file, whichever comes
-                    ' first; a shorter file leaves the remaining entries as they were.
-                    If Que > IndataConfig.Length - 1 Then Exit While
-                    Input(intFlie, str_package) '读数据，一次读一行
-                    str_package = str_package.Substring(str_package.IndexOf("=") + 1)
-
-                    ' CInt accepts the signed text the save routine writes for indices 194 to 420.
-                    IndataConfig(Que) = Cuint16(CInt(str_package))
-                    Que = Que + 1
-
-                End While
-                FileClose(intFlie)
-
-                ' Shows only the file name after the last backslash; with no backslash InStrRev
-                ' gives 0 and the whole name stays.
-                ToolStripLabel2.Text = Mid(fn, InStrRev(fn, "\") + 1)
-                ToolStripLabel1.Text = "配置文件"
+            ' Shows only the file name after the last backslash; with no backslash InStrRev
+            ' gives 0 and the whole name stays.
+            ToolStripLabel2.Text = Mid(fn, InStrRev(fn, "\") + 1)
+            ToolStripLabel1.Text = "配置文件"
 
 
-                ReadWriteFlag = True
-                ' The form stays disabled while the interface is rebuilt for the new model.
-                Me.Enabled = False
-                Common.Change_Interface(ControlType)
-                Me.select_MenuItem(-1)
-                Me.Enabled = True
-            Else
-                MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
-                FileClose(intFlie)
-            End If
+            ReadWriteFlag = True
+            ' The form stays disabled while the interface is rebuilt for the new model.
+            Me.Enabled = False
+            Common.Change_Interface(ControlType)
+            Me.select_MenuItem(-1)
+            If configP IsNot Nothing Then configP.ReadValueAll()
+            Me.Enabled = True
+            Return True
+        Else
+            FileClose(intFlie)
+            Return False
         End If
-
-    End Sub
+    End Function
 
     Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton15.Click
         '将当前Flash中保存的内容存入配置文件
@@ -126,8 +136,6 @@ Partial Public Class Frm_Main
 
 
         Dim intFile As Integer
-        Dim Que As Integer
-        Que = 0
         intFile = 0
 
         With saveFileDialog1
@@ -136,30 +144,9 @@ Partial Public Class Frm_Main
             .InitialDirectory = System.IO.Directory.GetCurrentDirectory
         End With
         If saveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Fun_Name_init()
             intFile = FreeFile()
             Try
-                FileOpen(intFile, saveFileDialog1.FileName, OpenMode.Output)
-                ReadWriteFlag = False
-                ' Line order must match the loader: "Ver", then the model line, then the values;
-                ' the loader keeps only the text after "=", so either model label reads back.
-                Print(intFile, "Ver=" & My.Application.Info.Version.ToString & vbNewLine)
-                If Val(InitValue(1)) = 1 Then
-                    Print(intFile, "Controller Number=" & InitValue(0) & vbNewLine)
-                Else
-                    Print(intFile, "控制器型号=" & InitValue(0) & vbNewLine)
-                End If
-                ' 768 entries, indices 0 to 767.
-                For Que = 0 To 767
-                    ' Indices 194 to 420 above 32768 are written signed; 32768 itself is written
-                    ' as is.
-                    If Que >= 194 And Que < 421 And IndataConfig(Que) > 32768 Then
-                        Print(intFile, GetName(Que) & "=" & Cint16(IndataConfig(Que)) & vbNewLine)
-                    Else
-                        Print(intFile, GetName(Que) & "=" & IndataConfig(Que) & vbNewLine)
-                    End If
-                Next
-                FileClose(intFile)
+                SaveHgm(intFile, saveFileDialog1.FileName)
                 MsgBox(Common.Info(ParaSet.info_Text.文件保存成功), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
 
             Catch ex As System.IO.IOException
@@ -171,6 +158,35 @@ Partial Public Class Frm_Main
                 MsgBox(ex.Message, MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
             End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' 把IndataConfig存入配置文件fn（文件号intFile）。
+    ''' </summary>
+    Friend Sub SaveHgm(ByVal intFile As Integer, ByVal fn As String)
+        Dim Que As Integer
+        Fun_Name_init()
+        FileOpen(intFile, fn, OpenMode.Output)
+        ReadWriteFlag = False
+        ' Line order must match the loader: "Ver", then the model line, then the values;
+        ' the loader keeps only the text after "=", so either model label reads back.
+        Print(intFile, "Ver=" & My.Application.Info.Version.ToString & vbNewLine)
+        If Val(InitValue(1)) = 1 Then
+            Print(intFile, "Controller Number=" & InitValue(0) & vbNewLine)
+        Else
+            Print(intFile, "控制器型号=" & InitValue(0) & vbNewLine)
+        End If
+        ' 768 entries, indices 0 to 767.
+        For Que = 0 To 767
+            ' Indices 194 to 420 above 32768 are written signed; 32768 itself is written
+            ' as is.
+            If Que >= 194 And Que < 421 And IndataConfig(Que) > 32768 Then
+                Print(intFile, GetName(Que) & "=" & Cint16(IndataConfig(Que)) & vbNewLine)
+            Else
+                Print(intFile, GetName(Que) & "=" & IndataConfig(Que) & vbNewLine)
+            End If
+        Next
+        FileClose(intFile)
     End Sub
 
     Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
@@ -195,6 +211,11 @@ Partial Public Class Frm_Main
         ProgressBar1.Value = 0
         ProgressBar1.Visible = True
         RemainBarValue = 100
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        ' 配置页的按钮显示或收起配置工具栏（换页时工具栏隐藏）
+        ToolStrip1.Visible = Not ToolStrip1.Visible
     End Sub
 
 End Class

@@ -425,6 +425,7 @@ Module MainWork
                     Define.InitValue(0) = GetConName(Define.ControlType) '当前窗体标题上的信息头
                     Call Change_Interface(Define.ControlType)  '选择控制器的类型和设置窗体标题栏
                     Frm_Main.select_MenuItem(Define.ControlType)
+                    If Define.configP IsNot Nothing Then Define.configP.ReadValueAll()
                     '选择控制器类型
                     Frm_Main.Enabled = True
                     Define.ReadWriteFlag = True
