@@ -64,9 +64,11 @@ Public Class ConfigTests
     Public Sub ReadConfigShowsTheControllerValuesInThePanel()
         Using ctl As New StandInController("HGM8150")
             Connect(ctl)
+            Dim regs() As UInt16 = CType(ModConfig.Clone(), UInt16())   ' case 2 读到的替身寄存器
             Assert.True(ReadWriteData(0, 6, 1313, 85))    ' idx 98 = 1300 + 13
+            regs(98) = 85
             ReadConfigAsCase6()
-            Assert.Equal(85, CInt(IndataConfig(98)))
+            Assert.Equal(regs, IndataConfig)
             Panel().ReadValueAll()
             Assert.Equal(85, configP.TrackBar69.Value)
             Assert.Equal(85D, configP.NumericUpDown72.Value)
