@@ -140,7 +140,7 @@ Partial Public Class Frm_Main
                 ' Power factor = P/√(P²+Q²); e.g. P 400 kW, Q 300 kVar → 0.80.
                 ModUb = (HScrollBar16.Value * ModConfig(733) / 1000) / Math.Sqrt((HScrollBar16.Value * ModConfig(733) / 1000) ^ 2 + (ModWb * HScrollBar15.Value / 1000) ^ 2)
             End If
-            Label22.Text = Format(HScrollBar15.Value / 10, "###0.0") & "%(" & Format(ModWb * HScrollBar15.Value / 1000, "0.0") & "kVar " & Format(ModUb, "0.00") & " lag)"
+            Label68.Text = Format(HScrollBar15.Value / 10, "###0.0") & "%(" & Format(ModWb * HScrollBar15.Value / 1000, "0.0") & "kVar " & Format(ModUb, "0.00") & " lag)"
             ' CInt rounds to the nearest integer, with halves going to the even number, so H7Value
             ' keeps three decimals.
             H7Value = CInt(ModUb * 1000) / 1000
@@ -229,7 +229,7 @@ Partial Public Class Frm_Main
         If Not SyncLoadFlag Then Exit Sub
         ' Stored before any recalculation. A later automatic correction of this slider re-enters
         ' the handler and stores again.
-        Define.IndataConfig(340 + 23 * 16 + 16) = Me.HScrollBar16.Value
+        Define.IndataConfig(340 + 23 * 16 + 16) = Me.HScrollBar16.Value And &HFFFF
         If ComboBox1.SelectedIndex = 0 Then
             If Me.RadioButton3.Checked = True Then  '滞后
                 '有功
@@ -360,6 +360,139 @@ Partial Public Class Frm_Main
                 Label68.Text = "---"
             End If
         End If
+    End Sub
+#End Region
+#Region "参数设置"
+    '时间、运行时间、次数、电能及8150模块参数：由HGM_Main的第5步写入（Data_Set_Arg），权限在那里检查
+    Private Sub SetJZData(ByVal Num As Data_Set_Arg)
+        JZDataNum = Num
+        ComCmd.WriteJZData = 0
+        ComCmd.WJZData = True
+        WorkNum = 4
+    End Sub
+    Private Sub TimeSet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeSet_Command.Click
+        SetJZData(Data_Set_Arg.Parameter1)
+    End Sub
+    Private Sub PCTime_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCTime_Command.Click
+        SetJZData(Data_Set_Arg.Parameter2)
+    End Sub
+    Private Sub RuntimeSet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RuntimeSet_Command.Click
+        SetJZData(Data_Set_Arg.Parameter3)
+    End Sub
+    Private Sub RunNumSet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunNumSet_Command.Click
+        SetJZData(Data_Set_Arg.Parameter4)
+    End Sub
+    '电能：kWh（NumericUpDown2）、kvarh（NumericUpDown3）、kVAh（NumericUpDown4）
+    Private Sub RunEnergySet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunEnergySet_Command.Click
+        SetJZData(Data_Set_Arg.Parameter5)
+    End Sub
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        SetJZData(Data_Set_Arg.Parameter6)
+    End Sub
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        SetJZData(Data_Set_Arg.Parameter7)
+    End Sub
+    '8150：模块地址（NumericUpDown8，4359）、优先级（NumericUpDown7，4360）
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        SetJZData(Data_Set_Arg.Parameter8)
+    End Sub
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        SetJZData(Data_Set_Arg.Parameter9)
+    End Sub
+    Private Sub NumericUpDown8_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown8.ValueChanged
+        IndataConfig(672 + 59) = NumericUpDown8.Value
+    End Sub
+    Private Sub NumericUpDown7_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown7.ValueChanged
+        IndataConfig(672 + 60) = NumericUpDown7.Value
+    End Sub
+#End Region
+#Region "同步参数"
+    '同步滑块与其寄存器4300+n：HScrollBar1~13同HScrollBar1_ValueChanged；HScrollBar17~32（TabPage17/18）取写配置时
+    '同样保留（WriteSync）而其余页面未用的偏移7、8、12、13、15、16、20、21、26~29、34~37，按与TabPage15相同的布局对应
+    Private ReadOnly SyncRegs() As Integer = {5, 11, 19, 10, 18, 25, 24, 33, 32, 22, 23, 30, 31, 20, 21, 35, 37, 34, 36, 27, 26, 29, 28, 12, 13, 15, 16, 7, 8}
+    Private Function SyncBars() As HScrollBar()
+        Return New HScrollBar() {HScrollBar1, HScrollBar2, HScrollBar3, HScrollBar4, HScrollBar5, HScrollBar6, HScrollBar7, HScrollBar8, HScrollBar9, HScrollBar10, HScrollBar11, HScrollBar12, HScrollBar13, _
+            HScrollBar17, HScrollBar18, HScrollBar19, HScrollBar20, HScrollBar21, HScrollBar22, HScrollBar23, HScrollBar24, HScrollBar25, HScrollBar26, HScrollBar27, HScrollBar28, HScrollBar29, HScrollBar30, HScrollBar31, HScrollBar32}
+    End Function
+    '用户拖动滑块时置Tag=1，ValueChanged只对此写入控制器；程序装入数值时不写
+    Private Sub HScrollBar1_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll, HScrollBar2.Scroll, HScrollBar3.Scroll, HScrollBar4.Scroll, HScrollBar5.Scroll, HScrollBar6.Scroll, HScrollBar7.Scroll, HScrollBar8.Scroll, HScrollBar9.Scroll, HScrollBar10.Scroll, HScrollBar11.Scroll, HScrollBar12.Scroll, HScrollBar13.Scroll, _
+        HScrollBar17.Scroll, HScrollBar18.Scroll, HScrollBar19.Scroll, HScrollBar20.Scroll, HScrollBar21.Scroll, HScrollBar22.Scroll, HScrollBar23.Scroll, HScrollBar24.Scroll, HScrollBar25.Scroll, HScrollBar26.Scroll, HScrollBar27.Scroll, HScrollBar28.Scroll, HScrollBar29.Scroll, HScrollBar30.Scroll, HScrollBar31.Scroll, HScrollBar32.Scroll
+        If e.NewValue <> CType(sender, HScrollBar).Value Then CType(sender, HScrollBar).Tag = 1
+    End Sub
+    Private Sub HScrollBar17_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar17.ValueChanged, HScrollBar18.ValueChanged, HScrollBar19.ValueChanged, HScrollBar20.ValueChanged, HScrollBar21.ValueChanged, HScrollBar22.ValueChanged, HScrollBar23.ValueChanged, HScrollBar24.ValueChanged, _
+        HScrollBar25.ValueChanged, HScrollBar26.ValueChanged, HScrollBar27.ValueChanged, HScrollBar28.ValueChanged, HScrollBar29.ValueChanged, HScrollBar30.ValueChanged, HScrollBar31.ValueChanged, HScrollBar32.ValueChanged
+        Dim HScrollBar As HScrollBar = sender
+        Dim n As Integer
+        If SyncHScrollChangeFlag = True And HScrollBar.Tag = 1 Then
+            HScrollBar.Tag = 0
+            n = SyncRegs(Array.IndexOf(SyncBars(), HScrollBar))
+            JZCSData(n) = HScrollBar.Value
+            ReDim JZDataBuf(0)
+            JZDataBuf(0) = HScrollBar.Value
+            ComCmd.WriteJZData = 4300 + n
+            IndataConfig(672 + n) = HScrollBar.Value
+            ComCmd.WJZData = True
+            WorkNum = 4
+        End If
+    End Sub
+    Private Sub TabControl3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl3.Click
+        SyncHScrollChangeFlag = False
+        SyncLoadFlag = False
+        TmrSyn.Enabled = True
+    End Sub
+    '把控制器的值（第3步在本页读入JZCSData，4300起）显示到滑块和标签上
+    Private Sub TmrSyn_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrSyn.Tick
+        Dim Bars() As HScrollBar = SyncBars()
+        Dim Lbls() As Label = {Label64, Label59, Label43, Label61, Label45, Label55, Label50, Label36, Label33, Label49, Label53, Label34, Label40}
+        Dim Divs() As Integer = {100, 1, 1, 1, 1, 100, 100, 100, 100, 10, 1, 10, 1}
+        Dim Units() As String = {"Hz", "%", "%", "%", "%", "Hz", "s", "Hz", "s", " %", " %", " %", " %"}
+        Dim i As Integer
+        If Connect_ConType <> ConType.HGM8150 Then Exit Sub
+        For i = 0 To Bars.Length - 1
+            Bars(i).Value = Math.Max(Bars(i).Minimum, Math.Min(Bars(i).Maximum, CInt(JZCSData(SyncRegs(i)))))
+            If i <= 12 Then Lbls(i).Text = Format(Bars(i).Value / Divs(i), IIf(Divs(i) = 1, "0", IIf(Divs(i) = 10, "0.0", "0.00"))) & Units(i)
+        Next
+        SyncHScrollChangeFlag = True
+        '负载设定（4340、4351~4354）只在进入页面时装入一次，之后由Button9/10/11/15写入
+        If Not SyncLoadFlag Then
+            NumericUpDown8.Value = Math.Min(NumericUpDown8.Maximum, JZCSData(59))
+            NumericUpDown7.Value = Math.Min(NumericUpDown7.Maximum, JZCSData(60))
+            If JZCSData(51) < ComboBox1.Items.Count Then ComboBox1.SelectedIndex = JZCSData(51)
+            HScrollBar14.Value = Math.Min(HScrollBar14.Maximum, CInt(JZCSData(40)))
+            If JZCSData(51) = 1 Then HScrollBar16.Minimum = -1000
+            HScrollBar16.Value = Math.Max(HScrollBar16.Minimum, Math.Min(HScrollBar16.Maximum, CInt(IIf(JZCSData(52) > 32767, JZCSData(52) - 65536, JZCSData(52)))))
+            RadioButton4.Checked = (JZCSData(53) = 1)
+            RadioButton3.Checked = Not RadioButton4.Checked
+            HScrollBar15.Value = Math.Min(HScrollBar15.Maximum, CInt(JZCSData(54)))
+            SyncLoadFlag = True
+            If ComboBox1.SelectedIndex >= 0 Then ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
+        End If
+        Label66.Text = Format(JZCSData(40) / 10, "0.0") & "%"
+        If JZCSData(51) < ComboBox1.Items.Count Then Label70.Text = ComboBox1.Items(JZCSData(51))
+        Label67.Text = Format(IIf(JZCSData(52) > 32767, JZCSData(52) - 65536, JZCSData(52)) / 10, "0.0") & "%"
+        Label69.Text = Format(JZCSData(54) / 1000, "0.000")
+    End Sub
+    Private Sub RadioButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton3.Click, RadioButton4.Click
+        HScrollBar15_ValueChanged(HScrollBar15, e)
+    End Sub
+    '负载设定写入控制器：HScrollBar14→4340，ComboBox1→4351，HScrollBar16→4352，滞后/进相和HScrollBar15→4353、4354
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click, Button10.Click, Button11.Click, Button15.Click
+        ReDim JZDataBuf(0)
+        Select Case CType(sender, Button).Name
+            Case Button9.Name
+                ComCmd.WriteJZData = 4340
+            Case Button10.Name
+                ComCmd.WriteJZData = 4351
+            Case Button11.Name
+                ComCmd.WriteJZData = 4352
+            Case Button15.Name
+                ReDim JZDataBuf(1)
+                ComCmd.WriteJZData = 4353
+                JZDataBuf(1) = IndataConfig(672 + 54)
+        End Select
+        JZDataBuf(0) = IndataConfig(ComCmd.WriteJZData - 4300 + 672)
+        ComCmd.WJZData = True
+        WorkNum = 4
     End Sub
 #End Region
 End Class
