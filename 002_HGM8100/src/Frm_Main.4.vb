@@ -407,8 +407,51 @@ Partial Public Class Frm_Main
 
 #End Region
 
+    '显示读到的历史记录：EventLog按读出的顺序（最新在前），第一列为序号
     Public Sub ReadLog()
+        DataGridView1.Rows.Clear()
+        For i As Integer = 0 To EventLog.GetUpperBound(0)
+            If EventLog(i, 1) Is Nothing Then Exit For '读记录时遇到空名称就停止了
+            DataGridView1.Rows.Add(i + 1, EventLog(i, 0), EventLog(i, 1), EventLog(i, 2), EventLog(i, 3))
+        Next
+    End Sub
 
+    '读历史记录，交给MainWork第8步
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        DataGridView1.Rows.Clear()
+        Button1.Enabled = False
+        ComCmd.ReadEventLog = True
+        WorkNum = 7
+    End Sub
+
+    '保存历史记录：表格中的每条记录一行，各列用Tab分开
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If DataGridView1.Rows.Count = 0 Then
+            MsgBox(Common.Info(ParaSet.info_Text.没有要保存的内容), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+            Exit Sub
+        End If
+        Dim savedig As New SaveFileDialog
+        savedig.FileName = "EventLog.txt"
+        savedig.Filter = "EventLog.txt|*.txt"
+        If savedig.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        Try
+            Using sw As New StreamWriter(savedig.FileName, False, System.Text.Encoding.UTF8)
+                For Each row As DataGridViewRow In DataGridView1.Rows
+                    sw.WriteLine(row.Cells(0).Value & vbTab & row.Cells(1).Value & vbTab & row.Cells(2).Value & vbTab & row.Cells(3).Value & vbTab & row.Cells(4).Value)
+                Next
+            End Using
+            MsgBox(Common.Info(ParaSet.info_Text.保存历史记录成功), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+        End Try
+    End Sub
+
+    '清除历史记录，确认后交给MainWork第9步（第9步先要密码）
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If MsgBox(Common.Info(ParaSet.info_Text.清除历史记录提示), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Common.Info(ParaSet.info_Text.警告)) <> MsgBoxResult.Yes Then Exit Sub
+        Button3.Enabled = False
+        ComCmd.ClrEventLog = True
+        WorkNum = 8
     End Sub
 
 End Class
