@@ -179,7 +179,7 @@ namespace AxWatchDisplay
         }
 
         /// <summary>
-        /// Where ActiveX can't be hosted (no COM), the gauge stays windowless.
+        /// Where ActiveX can't be hosted (no COM), the gauge stays windowless (and keeps its visibility).
         /// </summary>
         protected override void CreateHandle()
         {
@@ -188,6 +188,17 @@ namespace AxWatchDisplay
                 base.CreateHandle();
             }
             catch (System.NotSupportedException)
+            {
+            }
+        }
+
+        protected override void SetVisibleCore(bool value)
+        {
+            try
+            {
+                base.SetVisibleCore(value);
+            }
+            catch (System.NotImplementedException)
             {
             }
         }

@@ -108,7 +108,14 @@ Partial Public Class Frm_Main
    End Sub
 
    Private Sub SubDispData()    '显示数据子程序
-
+      For k As Integer = 0 To DataNum.总数 - 1
+         If ComData_Err Or Com_Err Then
+            DispData(k) = "---"
+         Else
+            DispData(k) = DispValue(k)
+         End If
+      Next
+      If monP2 IsNot Nothing Then monP2.ShowData()
    End Sub
 
 #End Region
@@ -130,7 +137,7 @@ Partial Public Class Frm_Main
 
 #Region "'1=主  据"
    '-------监控-显示控制----------------
-   Private Sub SetWatchEngineDisLoad()
+   Friend Sub SetWatchEngineDisLoad()
       Dim i As Byte
       '------设置凸轮显示个数-----
       For i = 0 To 3
@@ -167,7 +174,7 @@ Partial Public Class Frm_Main
    End Sub
 
 
-   Private Sub SetWatchElectricDisLoad()
+   Friend Sub SetWatchElectricDisLoad()
       Dim i As Byte
       '-----设置电量显示个数-----
       For i = 0 To 11

@@ -379,7 +379,13 @@ Module Mod_ComProtocol
         保留3 = 15
     End Enum
 
+    ''' <summary>
+    ''' 发动机仪表的名称随其显示量（EngineDispNum）更新
+    ''' </summary>
     Public Sub ChangeAw()
-
+        Dim Lab() As Label = {Frm_Main.Label19, Frm_Main.Label20, Frm_Main.Label21, Frm_Main.Label22}
+        For i As Integer = 0 To 3
+            Lab(i).Text = DataName(1, EngineDispNum(i))
+        Next
     End Sub
 End Module

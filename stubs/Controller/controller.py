@@ -35,6 +35,8 @@ R[217], R[9000] = MODELS[opt.model]   # model code and 8110/8120 variant
 R[25000:25100] = [8224] * 100         # sensor words, the program's default
 R[0] = 0x0200                         # auto mode
 R[43] = 0x0001                        # mains normal
+R[48:54] = [400, 401, 399, 231, 232, 230]; R[57] = 500 if fam110 else 5000   # mains (bus) voltages, frequency
+R[131:137] = [85, 350, 75, 0, 242, 276]   # water temp C, oil kPa, fuel %, speed r/min, battery and charger x0.1 V
 R[199:209] = [1234, 5, 7, 56, 10, 1, 3, 1, 12, 1]   # run time h/m/s, starts, kWh/kvarh/kVAh x10 (low, high)
 
 
@@ -47,10 +49,10 @@ def engine(run):
     f = 500 if fam110 else 5000
     if run:
         R[0] |= 0x8000; R[37] |= 0x0001; R[43] |= 0x0004
-        R[75:81] = [398, 400, 397, 230, 231, 229]; R[84] = f
+        R[75:81] = [398, 400, 397, 230, 231, 229]; R[84] = f; R[134] = 1500
     else:
         R[0] &= ~0x8000; R[37] &= ~0x0001; R[43] &= ~0x000C
-        R[75:81] = [0] * 6; R[84] = 0
+        R[75:81] = [0] * 6; R[84] = 0; R[134] = 0
     load()
 
 
@@ -58,7 +60,8 @@ def load():
     # Currents, power and power factor follow the generator breaker (43 bit 3).
     on = R[43] & 8
     R[95:98] = [2000, 2010, 1990] if on else [0] * 3
-    R[109], R[110] = (1241, 0) if on else (0, 0)
+    R[103:111] = [414, 0, 415, 0, 412, 0, 1241, 0] if on else [0] * 8             # active power A, B, C, total x0.1 kW
+    R[111:127] = [200, 0, 201, 0, 199, 0, 600, 0, 460, 0, 461, 0, 458, 0, 1379, 0] if on else [0] * 16  # kvar, kVA
     R[130] = (90 if fam110 else 900) if on else 0
 
 
