@@ -13,6 +13,8 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            ' 输入口标签按中文代码页（936）编码，与控制器一致
+            System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("zh-CN")
             ' Define 的字段引用 Frm_Main 的默认实例，须在窗体之前初始化
             System.Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(GetType(Define).TypeHandle)
             Me.MainForm = Global.HGM8100.Frm_Main

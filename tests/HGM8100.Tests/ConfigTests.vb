@@ -1,6 +1,4 @@
 ' 配置：读、写（经替身控制器）、输入口标签、配置文件的存取
-' 各测试共用程序的模块状态（Define）与启动目录，不能并行
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Public Class ConfigTests
     Implements IDisposable
 

@@ -1,6 +1,4 @@
 ' 历史记录（第4页）：读出（未满与写满回绕）、清除，对着替身控制器
-' 各测试共用程序的全局状态和同一个替身端口名（TestSupport按进程号取名），并行运行会互相卡死
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class EventLogTests
 

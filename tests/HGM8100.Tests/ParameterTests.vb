@@ -1,6 +1,4 @@
 ' 第6页参数设置（HGM_Main第5步）：按钮、滑块经控件自身的事件引发，写入替身控制器后由下一次轮询读回
-' 各测试共用程序的全局状态（Define、COM）和按进程号取名的替身端口，不能并行
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class ParameterTests
 

@@ -1,5 +1,4 @@
 ' 右键菜单与软件设置：型号、语言、Init.ini、停止位与端口
-<Collection("StandInController")>
 Public Class SettingsTests
 
     ' 程序的默认窗体实例（先碰 Define，再取窗体，次序同程序启动）

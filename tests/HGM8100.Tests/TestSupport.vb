@@ -1,4 +1,7 @@
 ' 测试辅助：程序启动目录的准备，以及在伪终端上运行的替身控制器（stubs/Controller/start.sh）
+' 各测试共用程序的模块状态（Define、COM）、启动目录和同一个替身端口名，不能并行
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Friend Module TestSupport
 
     Friend ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
