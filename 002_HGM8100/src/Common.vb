@@ -1851,6 +1851,51 @@ Lab_Data_Err:
                 Next
                 .ComboBox12.Items.Clear()
                 .ComboBox12.Items.AddRange(Pressure_C)
+                ' 其余下拉框按其所编辑的配置项（与打印导出所用的列表相同）填入选项
+                Dim Arlm_Data() As String = {"警告", "报警停机", "无动作"}
+                Dim Bar_Rate() As String = {"500", "250K", "125K", "50K"}
+                Dim Hours(23) As String, Minutes(59) As String
+                For i As Integer = 0 To 59
+                    If i < 24 Then Hours(i) = CStr(i)
+                    Minutes(i) = CStr(i)
+                Next
+                Dim ComboLists()() As Object = { _
+                    New Object() {MainsType_C, .ComboBox1, .ComboBox4, .ComboBox72, .ComboBox73, .ComboBox74}, _
+                    New Object() {New String() {"2", "4", "6", "8"}, .ComboBox5}, _
+                    New Object() {Action_C, .ComboBox6, .ComboBox8, .ComboBox9, .ComboBox36, .ComboBox37, .ComboBox38, .ComboBox45, .ComboBox68, .ComboBox69, .ComboBox77, .ComboBox126}, _
+                    New Object() {DelayType_C, .ComboBox7}, _
+                    New Object() {Temperature_C, .ComboBox10, .ComboBox16}, _
+                    New Object() {Arlm_Data, .ComboBox11, .ComboBox13, .ComboBox15, .ComboBox17}, _
+                    New Object() {Percentage_C, .ComboBox14}, _
+                    New Object() {SensorType_C, .ComboBox18}, _
+                    New Object() {OutputAv_C, .ComboBox54, .ComboBox55, .ComboBox56, .ComboBox57, .ComboBox58, .ComboBox59, .ComboBox2, .ComboBox3}, _
+                    New Object() {OutputA_C, .ComboBox41, .ComboBox22, .ComboBox39, .ComboBox23}, _
+                    New Object() {InputAv_C, .ComboBox30, .ComboBox31, .ComboBox32}, _
+                    New Object() {InputRanage_C, .ComboBox33, .ComboBox34, .ComboBox35}, _
+                    New Object() {TimingType_C, .ComboBox24}, New Object() {BoosterType_C, .ComboBox26}, _
+                    New Object() {LoadActing_C, .ComboBox25, .ComboBox47}, _
+                    New Object() {New String() {"全部开机", "按需求开机"}, .ComboBox52}, _
+                    New Object() {NotSyncActing_C, .ComboBox53}, New Object() {ComLessActing_C, .ComboBox66}, _
+                    New Object() {EngineType_C, .ComboBox44}, _
+                    New Object() {New String() {"不动作", "跳闸"}, .ComboBox70}, _
+                    New Object() {ModComm_C, .ComboBox71}, _
+                    New Object() {Bar_Rate, .ComboBox46}, New Object() {New String() {"250K", "125K", "50K"}, .ComboBox49}, _
+                    New Object() {RemoteContral_C, .ComboBox75, .ComboBox76}, _
+                    New Object() {GenActive_C, .ComboBox78, .ComboBox79, .ComboBox80, .ComboBox81}, _
+                    New Object() {ShangDianModule_C, .ComboBox114}, New Object() {Language_C, .ComboBox115}, _
+                    New Object() {New String() {"2", "1"}, .ComboBox116}, _
+                    New Object() {DaiZai_C, .ComboBox117}, New Object() {Cycle_C, .ComboBox118, .ComboBox122}, _
+                    New Object() {Hours, .ComboBox120, .ComboBox124}, New Object() {Minutes, .ComboBox121, .ComboBox125}}
+                For Each ComboList() As Object In ComboLists
+                    For c As Integer = 1 To ComboList.Length - 1
+                        tempCombo = ComboList(c)
+                        tempCombo.Items.Clear()
+                        tempCombo.Items.AddRange(ComboList(0))
+                    Next
+                Next
+                ' 时间段、组合输出的当前序号随所选页签
+                .Label620.Text = .TabControl14.SelectedIndex + 1
+                .Label599.Text = .TabControl15.SelectedIndex + 1
             End With
         End If
     End Sub

@@ -505,4 +505,226 @@ Partial Public Class ConfigPanel
             TrackBars(i - 102).Value = dev.Value
         End If
     End Sub
+
+    ''' <summary>
+    ''' 滑块、数值框、显示标签、配置索引与显示方式一一对应（索引见 Fun_Name_init）。显示方式：T 时间，
+    ''' V1/F2 市电额定电压/频率的百分比，V87 发电额定电压的百分比，C 温度，P 压力，% 百分比，
+    ''' V 电压，DV 0.1V（数值框一位小数），N 数值。
+    ''' </summary>
+    Private Function SliderRow(ByVal dev As Control) As Object()
+        Dim Rows()() As Object = { _
+            New Object() {TrackBar7, NumericUpDown8, Label33, 9, "V1"}, _
+            New Object() {TrackBar8, NumericUpDown9, Label34, 10, "V1"}, _
+            New Object() {TrackBar9, NumericUpDown10, Label35, 11, "T"}, _
+            New Object() {TrackBar10, NumericUpDown11, Label38, 13, "V1"}, _
+            New Object() {TrackBar11, NumericUpDown12, Label77, 14, "V1"}, _
+            New Object() {TrackBar12, NumericUpDown13, Label88, 15, "T"}, _
+            New Object() {TrackBar13, NumericUpDown14, Label98, 17, "F2"}, _
+            New Object() {TrackBar14, NumericUpDown15, Label99, 18, "F2"}, _
+            New Object() {TrackBar15, NumericUpDown16, Label100, 19, "T"}, _
+            New Object() {TrackBar16, NumericUpDown17, Label110, 21, "F2"}, _
+            New Object() {TrackBar17, NumericUpDown18, Label111, 22, "F2"}, _
+            New Object() {TrackBar18, NumericUpDown19, Label112, 23, "T"}, _
+            New Object() {TrackBar19, NumericUpDown20, Label127, 27, "T"}, _
+            New Object() {TrackBar20, NumericUpDown21, Label128, 29, "T"}, _
+            New Object() {TrackBar21, NumericUpDown22, Label130, 30, "T"}, _
+            New Object() {TrackBar22, NumericUpDown23, Label132, 31, "T"}, _
+            New Object() {TrackBar23, NumericUpDown24, Label134, 32, "T"}, _
+            New Object() {TrackBar24, NumericUpDown25, Label137, 33, "T"}, _
+            New Object() {TrackBar25, NumericUpDown26, Label143, 34, "T"}, _
+            New Object() {TrackBar26, NumericUpDown27, Label151, 28, "T"}, _
+            New Object() {TrackBar27, NumericUpDown28, Label157, 35, "T"}, _
+            New Object() {TrackBar28, NumericUpDown29, Label159, 36, "T"}, _
+            New Object() {TrackBar29, NumericUpDown30, Label162, 37, "T"}, _
+            New Object() {TrackBar30, NumericUpDown31, Label166, 38, "T"}, _
+            New Object() {TrackBar31, NumericUpDown32, Label170, 39, "T"}, _
+            New Object() {TrackBar54, NumericUpDown57, Label262, 70, "DV"}, _
+            New Object() {TrackBar55, NumericUpDown58, Label263, 71, "DV"}, _
+            New Object() {TrackBar56, NumericUpDown59, Label264, 72, "T"}, _
+            New Object() {TrackBar57, NumericUpDown60, Label277, 44, "T"}, _
+            New Object() {TrackBar62, NumericUpDown65, Label298, 92, "V"}, _
+            New Object() {TrackBar63, NumericUpDown66, Label300, 93, "V"}, _
+            New Object() {TrackBar64, NumericUpDown67, Label305, 95, "V87"}, _
+            New Object() {TrackBar65, NumericUpDown68, Label306, 96, "T"}, _
+            New Object() {TrackBar66, NumericUpDown69, Label313, 107, "V87"}, _
+            New Object() {TrackBar67, NumericUpDown70, Label314, 108, "V87"}, _
+            New Object() {TrackBar68, NumericUpDown71, Label315, 109, "T"}, _
+            New Object() {TrackBar107, NumericUpDown111, Label86, 146, "T"}, _
+            New Object() {TrackBar108, NumericUpDown112, Label484, 145, "%"}, _
+            New Object() {TrackBar109, NumericUpDown113, Label488, 144, "%"}, _
+            New Object() {TrackBar110, NumericUpDown114, Label494, 151, "T"}, _
+            New Object() {TrackBar111, NumericUpDown115, Label497, 150, "%"}, _
+            New Object() {TrackBar112, NumericUpDown137, Label501, 149, "%"}, _
+            New Object() {TrackBar158, NumericUpDown159, Label68, 156, "T"}, _
+            New Object() {TrackBar159, NumericUpDown160, Label691, 155, "%"}, _
+            New Object() {TrackBar160, NumericUpDown161, Label731, 154, "%"}, _
+            New Object() {TrackBar99, NumericUpDown102, Label452, 208, "C"}, _
+            New Object() {TrackBar100, NumericUpDown103, Label454, 209, "C"}, _
+            New Object() {TrackBar101, NumericUpDown104, Label456, 210, "T"}, _
+            New Object() {TrackBar102, NumericUpDown105, Label464, 198, "C"}, _
+            New Object() {TrackBar103, NumericUpDown106, Label466, 199, "T"}, _
+            New Object() {TrackBar104, NumericUpDown107, Label468, 204, "C"}, _
+            New Object() {TrackBar105, NumericUpDown108, Label476, 205, "C"}, _
+            New Object() {TrackBar106, NumericUpDown109, Label478, 206, "T"}, _
+            New Object() {TrackBar139, NumericUpDown138, Label623, 240, "T"}, _
+            New Object() {TrackBar140, NumericUpDown139, Label624, 238, "C"}, _
+            New Object() {TrackBar141, NumericUpDown140, Label633, 239, "C"}, _
+            New Object() {TrackBar142, NumericUpDown141, Label641, 244, "T"}, _
+            New Object() {TrackBar143, NumericUpDown142, Label642, 242, "C"}, _
+            New Object() {TrackBar144, NumericUpDown143, Label645, 243, "C"}, _
+            New Object() {TrackBar113, NumericUpDown116, Label508, 252, "P"}, _
+            New Object() {TrackBar114, NumericUpDown117, Label510, 253, "T"}, _
+            New Object() {TrackBar115, NumericUpDown118, Label512, 259, "P"}, _
+            New Object() {TrackBar116, NumericUpDown119, Label522, 260, "P"}, _
+            New Object() {TrackBar117, NumericUpDown120, Label524, 261, "T"}, _
+            New Object() {TrackBar118, NumericUpDown121, Label531, 302, "%"}, _
+            New Object() {TrackBar119, NumericUpDown122, Label533, 303, "%"}, _
+            New Object() {TrackBar120, NumericUpDown123, Label535, 304, "T"}, _
+            New Object() {TrackBar121, NumericUpDown124, Label544, 332, "%"}, _
+            New Object() {TrackBar122, NumericUpDown125, Label546, 333, "%"}, _
+            New Object() {TrackBar123, NumericUpDown126, Label548, 334, "T"}, _
+            New Object() {TrackBar124, NumericUpDown127, Label560, 339, "N"}, _
+            New Object() {TrackBar125, NumericUpDown128, Label562, 340, "T"}, _
+            New Object() {TrackBar126, NumericUpDown129, Label568, 342, "N"}, _
+            New Object() {TrackBar127, NumericUpDown130, Label570, 343, "T"}, _
+            New Object() {TrackBar128, NumericUpDown131, Label576, 345, "N"}, _
+            New Object() {TrackBar129, NumericUpDown132, Label578, 346, "N"}, _
+            New Object() {TrackBar130, NumericUpDown133, Label580, 347, "T"}, _
+            New Object() {TrackBar131, NumericUpDown134, Label588, 349, "N"}, _
+            New Object() {TrackBar132, NumericUpDown135, Label590, 350, "N"}, _
+            New Object() {TrackBar133, NumericUpDown136, Label592, 351, "T"}}
+        For Each Row() As Object In Rows
+            If Row(0) Is dev Or Row(1) Is dev Then Return Row
+        Next
+        Return Nothing
+    End Function
+    Private Sub NUDMultiCommon_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDown8.ValueChanged, NumericUpDown9.ValueChanged, NumericUpDown10.ValueChanged, NumericUpDown11.ValueChanged, NumericUpDown12.ValueChanged, NumericUpDown13.ValueChanged, NumericUpDown14.ValueChanged, NumericUpDown15.ValueChanged, _
+    NumericUpDown16.ValueChanged, NumericUpDown17.ValueChanged, NumericUpDown18.ValueChanged, NumericUpDown19.ValueChanged, NumericUpDown20.ValueChanged, NumericUpDown21.ValueChanged, NumericUpDown22.ValueChanged, NumericUpDown23.ValueChanged, _
+    NumericUpDown24.ValueChanged, NumericUpDown25.ValueChanged, NumericUpDown26.ValueChanged, NumericUpDown27.ValueChanged, NumericUpDown28.ValueChanged, NumericUpDown29.ValueChanged, NumericUpDown30.ValueChanged, NumericUpDown31.ValueChanged, _
+    NumericUpDown32.ValueChanged, NumericUpDown65.ValueChanged, NumericUpDown66.ValueChanged, NumericUpDown67.ValueChanged, NumericUpDown68.ValueChanged, NumericUpDown69.ValueChanged, NumericUpDown70.ValueChanged, NumericUpDown71.ValueChanged, _
+    NumericUpDown111.ValueChanged, NumericUpDown112.ValueChanged, NumericUpDown113.ValueChanged, NumericUpDown114.ValueChanged, NumericUpDown115.ValueChanged, NumericUpDown137.ValueChanged, NumericUpDown159.ValueChanged, NumericUpDown160.ValueChanged, _
+    NumericUpDown161.ValueChanged, NumericUpDown138.ValueChanged, NumericUpDown139.ValueChanged, NumericUpDown140.ValueChanged, NumericUpDown141.ValueChanged, NumericUpDown142.ValueChanged, NumericUpDown143.ValueChanged, NumericUpDown127.ValueChanged, _
+    NumericUpDown128.ValueChanged, NumericUpDown129.ValueChanged, NumericUpDown130.ValueChanged, NumericUpDown131.ValueChanged, NumericUpDown132.ValueChanged, NumericUpDown133.ValueChanged, NumericUpDown134.ValueChanged, NumericUpDown135.ValueChanged, _
+    NumericUpDown136.ValueChanged
+        If Not LoadReady Then Exit Sub
+        Dim Row() As Object = SliderRow(sender)
+        Dim dev As NumericUpDown = sender
+        ' 一位小数的数值框对应的滑块以 0.1 为单位
+        If Row(4) = "DV" Then
+            CType(Row(0), TrackBar).Value = dev.Value * 10
+        Else
+            CType(Row(0), TrackBar).Value = dev.Value
+        End If
+    End Sub
+    Private Sub TBMultiCommon_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBar7.ValueChanged, TrackBar8.ValueChanged, TrackBar9.ValueChanged, TrackBar10.ValueChanged, TrackBar11.ValueChanged, TrackBar12.ValueChanged, TrackBar13.ValueChanged, TrackBar14.ValueChanged, _
+    TrackBar15.ValueChanged, TrackBar16.ValueChanged, TrackBar17.ValueChanged, TrackBar18.ValueChanged, TrackBar19.ValueChanged, TrackBar20.ValueChanged, TrackBar21.ValueChanged, TrackBar22.ValueChanged, _
+    TrackBar23.ValueChanged, TrackBar24.ValueChanged, TrackBar25.ValueChanged, TrackBar26.ValueChanged, TrackBar27.ValueChanged, TrackBar28.ValueChanged, TrackBar29.ValueChanged, TrackBar30.ValueChanged, _
+    TrackBar31.ValueChanged, TrackBar54.ValueChanged, TrackBar55.ValueChanged, TrackBar56.ValueChanged, TrackBar57.ValueChanged, TrackBar62.ValueChanged, TrackBar63.ValueChanged, TrackBar64.ValueChanged, _
+    TrackBar65.ValueChanged, TrackBar66.ValueChanged, TrackBar67.ValueChanged, TrackBar68.ValueChanged, TrackBar107.ValueChanged, TrackBar108.ValueChanged, TrackBar109.ValueChanged, TrackBar110.ValueChanged, _
+    TrackBar111.ValueChanged, TrackBar112.ValueChanged, TrackBar158.ValueChanged, TrackBar159.ValueChanged, TrackBar160.ValueChanged, TrackBar99.ValueChanged, TrackBar100.ValueChanged, TrackBar101.ValueChanged, _
+    TrackBar102.ValueChanged, TrackBar103.ValueChanged, TrackBar104.ValueChanged, TrackBar105.ValueChanged, TrackBar106.ValueChanged, TrackBar139.ValueChanged, TrackBar140.ValueChanged, TrackBar141.ValueChanged, _
+    TrackBar142.ValueChanged, TrackBar143.ValueChanged, TrackBar144.ValueChanged, TrackBar113.ValueChanged, TrackBar114.ValueChanged, TrackBar115.ValueChanged, TrackBar116.ValueChanged, TrackBar117.ValueChanged, _
+    TrackBar118.ValueChanged, TrackBar119.ValueChanged, TrackBar120.ValueChanged, TrackBar121.ValueChanged, TrackBar122.ValueChanged, TrackBar123.ValueChanged, TrackBar124.ValueChanged, TrackBar125.ValueChanged, _
+    TrackBar126.ValueChanged, TrackBar127.ValueChanged, TrackBar128.ValueChanged, TrackBar129.ValueChanged, TrackBar130.ValueChanged, TrackBar131.ValueChanged, TrackBar132.ValueChanged, TrackBar133.ValueChanged
+        If Not LoadReady Then Exit Sub
+        Dim Row() As Object = SliderRow(sender)
+        Dim dev As TrackBar = sender
+        Dim Lab As Label = Row(2)
+        Select Case Row(4)
+            Case "T"
+                Lab.Text = DisTime(dev.Value, 1)
+            Case "V1"
+                Lab.Text = dev.Value & "%" & "(" & CLng(IndataConfig(1) * dev.Value / 100) & "V)"
+            Case "F2"
+                Lab.Text = dev.Value & "%" & "(" & Format(IndataConfig(2) * dev.Value / (10 * 100), "0.0") & "Hz)"
+            Case "V87"
+                Lab.Text = dev.Value & "%" & "(" & CLng(IndataConfig(87) * dev.Value / 100) & "V)"
+            Case "C"
+                Lab.Text = CToFChange(dev.Value)
+            Case "P"
+                Lab.Text = kPaToPChange(dev.Value)
+            Case "%"
+                Lab.Text = dev.Value & "%"
+            Case "V"
+                Lab.Text = dev.Value & "V"
+            Case "DV"
+                Lab.Text = Format(dev.Value / 10, "0.0") & "V"
+            Case Else
+                Lab.Text = dev.Value
+        End Select
+        If Row(4) = "DV" Then
+            CType(Row(1), NumericUpDown).Value = Format(dev.Value / 10, "0.0")
+        Else
+            CType(Row(1), NumericUpDown).Value = dev.Value
+        End If
+        ' 下限可为负的滑块（温度）按 16 位补码存放
+        IndataConfig(Row(3)) = Cuint16(dev.Value)
+    End Sub
+
+    ''' <summary>
+    ''' 使能选框：勾选时其参数面板可编辑，配置项存 1/0（索引见 Fun_Name_init）。
+    ''' </summary>
+    Private Sub CheckBoxMulti_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox12.CheckedChanged, CheckBox13.CheckedChanged, CheckBox14.CheckedChanged, CheckBox15.CheckedChanged, _
+    CheckBox16.CheckedChanged, CheckBox17.CheckedChanged, CheckBox18.CheckedChanged, CheckBox35.CheckedChanged, CheckBox36.CheckedChanged, CheckBox37.CheckedChanged, CheckBox40.CheckedChanged, CheckBox41.CheckedChanged, _
+    CheckBox42.CheckedChanged, CheckBox43.CheckedChanged, CheckBox44.CheckedChanged, CheckBox45.CheckedChanged, CheckBox46.CheckedChanged, CheckBox47.CheckedChanged, CheckBox50.CheckedChanged, CheckBox53.CheckedChanged, _
+    CheckBox54.CheckedChanged, CheckBox55.CheckedChanged, CheckBox56.CheckedChanged, CheckBox52.CheckedChanged, CheckBox59.CheckedChanged, CheckBox60.CheckedChanged
+        If Not LoadReady Then Exit Sub
+        Dim Dev As CheckBox = sender
+        Dim Rows()() As Object = { _
+            New Object() {CheckBox4, Panel2, 8}, New Object() {CheckBox5, Panel3, 12}, New Object() {CheckBox6, Panel6, 16}, New Object() {CheckBox7, Panel7, 20}, _
+            New Object() {CheckBox12, Panel12, 46}, New Object() {CheckBox13, Panel10, 61}, New Object() {CheckBox14, Panel11, 65}, New Object() {CheckBox15, Panel13, 52}, _
+            New Object() {CheckBox16, Panel14, 49}, New Object() {CheckBox17, Panel28, 56}, New Object() {CheckBox18, Panel47, 69}, _
+            New Object() {CheckBox35, Panel27, 207}, New Object() {CheckBox36, Panel30, 197}, New Object() {CheckBox37, Panel29, 203}, New Object() {CheckBox55, Panel64, 237}, New Object() {CheckBox56, Panel65, 241}, _
+            New Object() {CheckBox40, Panel34, 251}, New Object() {CheckBox41, Panel33, 258}, New Object() {CheckBox42, Panel36, 301}, New Object() {CheckBox43, Panel35, 331}, _
+            New Object() {CheckBox44, Panel39, 338}, New Object() {CheckBox45, Panel38, 341}, New Object() {CheckBox46, Panel40, 344}, New Object() {CheckBox47, Panel41, 348}, _
+            New Object() {CheckBox53, Panel58, 143}, New Object() {CheckBox54, Panel61, 148}, New Object() {CheckBox50, Panel67, 153}, _
+            New Object() {CheckBox52, NumericUpDown1, 713}, New Object() {CheckBox59, ComboBox75, 759}, New Object() {CheckBox60, ComboBox76, 763}}
+        For Each Row() As Object In Rows
+            If Row(0) Is Dev Then
+                CType(Row(1), Control).Enabled = Dev.Checked
+                IndataConfig(Row(2)) = IIf(Dev.Checked, 1, 0)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 曲线按钮：记下所在组的传感器类型、标题与曲线下拉框，把该传感器的 8 个点（X 电阻在前、Y 值在后，
+    ''' 见 Fun_Name_init）取入 DisCurve 并画出。
+    ''' </summary>
+    Private Sub ButtonCurve_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click, Button5.Click, Button6.Click, Button7.Click
+        Dim Group As Integer = Array.IndexOf(New Object() {Button4, Button5, Button6, Button7}, sender)
+        Dim Boxes() As ComboBox = {ComboBox10, ComboBox12, ComboBox14, ComboBox16}
+        Dim Captions() As GroupBox = {GroupBox36, GroupBox43, GroupBox46, GroupBox48}
+        Dim Points() As Integer = {211, 262, 305, 352}
+        ' 温度、压力、液位各为类型 1-3；可编程传感器取其所选类型
+        Curve_Type = IIf(Group = 3, ComboBox18.SelectedIndex, Group + 1)
+        Curve_CommBox = Boxes(Group)
+        Curve_Caption = Captions(Group).Text & " " & Curve_CommBox.Text
+        ReDim DisCurve.Points(7)
+        For i As Integer = 0 To 7
+            DisCurve.Points(i).X = Cint16(IndataConfig(Points(Group) + i))
+            DisCurve.Points(i).Y = Cint16(IndataConfig(Points(Group) + 8 + i))
+        Next
+        Dim Frm As New Form
+        Frm.Text = Curve_Caption
+        Frm.ClientSize = New Size(400, 300)
+        AddHandler Frm.Paint, AddressOf DrawCurve
+        Frm.Show(Me.FindForm)
+    End Sub
+    Private Sub DrawCurve(ByVal sender As Object, ByVal e As PaintEventArgs)
+        Dim Area As Rectangle = CType(sender, Form).ClientRectangle
+        Dim MinX, MaxX, MinY, MaxY As Integer
+        Dim Pts(7) As PointF
+        Area.Inflate(-40, -30)
+        MinX = DisCurve.Points(0).X : MaxX = MinX : MinY = DisCurve.Points(0).Y : MaxY = MinY
+        For Each P As Point In DisCurve.Points
+            MinX = Math.Min(MinX, P.X) : MaxX = Math.Max(MaxX, P.X) : MinY = Math.Min(MinY, P.Y) : MaxY = Math.Max(MaxY, P.Y)
+        Next
+        e.Graphics.DrawRectangle(Pens.Gray, Area)
+        For i As Integer = 0 To 7
+            Pts(i) = New PointF(Area.Left + Area.Width * (DisCurve.Points(i).X - MinX) / Math.Max(1, MaxX - MinX), Area.Bottom - Area.Height * (DisCurve.Points(i).Y - MinY) / Math.Max(1, MaxY - MinY))
+            e.Graphics.DrawString("(" & DisCurve.Points(i).X & "," & DisCurve.Points(i).Y & ")", Me.Font, Brushes.Black, Pts(i))
+        Next
+        e.Graphics.DrawLines(Pens.Blue, Pts)
+    End Sub
 End Class

@@ -458,7 +458,7 @@ Partial Public Class ConfigPanel
             Next
         End If
     End Sub
-    Private Sub TextBox24_Click(sender As Object, e As EventArgs) Handles TextBox26.GotFocus, TextBox25.GotFocus, TextBox24.GotFocus
+    Private Sub TextBox24_Click(sender As Object, e As EventArgs) Handles TextBox26.GotFocus, TextBox25.GotFocus, TextBox24.GotFocus, TextBox1.GotFocus
         Dim ComBox As TextBox = sender
         ' The prompt is cleared on focus so that typing does not append to it.
         If ComBox.Text <> ParaSet.info_Text_C(47) Then
@@ -468,7 +468,7 @@ Partial Public Class ConfigPanel
             ComBox.ForeColor = Color.Black
         End If
     End Sub
-    Private Sub TextBox26_TextChanged(sender As Object, e As EventArgs) Handles TextBox26.TextChanged, TextBox25.TextChanged, TextBox24.TextChanged
+    Private Sub TextBox26_TextChanged(sender As Object, e As EventArgs) Handles TextBox26.TextChanged, TextBox25.TextChanged, TextBox24.TextChanged, TextBox1.TextChanged
         Dim ComBox As TextBox = sender
         If ComBox.Text <> Common.Info(ParaSet.info_Text.输入显示内容) And ComBox.Text <> "" Then
             ' 20 is the label size: ten words of two bytes.
@@ -476,7 +476,7 @@ Partial Public Class ConfigPanel
             ComBox.ForeColor = Color.Black
         End If
     End Sub
-    Private Sub TextBoxInputText_LostFocus(sender As Object, e As EventArgs) Handles TextBox26.LostFocus, TextBox25.LostFocus, TextBox24.LostFocus
+    Private Sub TextBoxInputText_LostFocus(sender As Object, e As EventArgs) Handles TextBox26.LostFocus, TextBox25.LostFocus, TextBox24.LostFocus, TextBox1.LostFocus
         Dim ComBox As TextBox = sender
         If LoadReady = False Then Exit Sub
         ' Whitespace-only text falls back to the grey prompt.
@@ -520,7 +520,7 @@ Partial Public Class ConfigPanel
             End Select
         End If
     End Sub
-    Private Sub TextBoxInputText_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox26.KeyUp, TextBox25.KeyUp, TextBox24.KeyUp
+    Private Sub TextBoxInputText_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox26.KeyUp, TextBox25.KeyUp, TextBox24.KeyUp, TextBox1.KeyUp
         Dim ComBox As TextBox = sender
         InPortZK(ComBox)
     End Sub
@@ -564,6 +564,68 @@ Partial Public Class ConfigPanel
                 End If
             End If
         Next
+    End Sub
+    ''' <summary>
+    ''' The tabs of TabControl12 hold inputs 1-3, 4-6 and 7-9; a switch shows the words of the chosen
+    ''' three. LoadInput is held off meanwhile, so showing them writes nothing back.
+    ''' </summary>
+    Private Sub TabControl12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl12.SelectedIndexChanged
+        Dim Sets() As ComboBox = {ComboBox27, ComboBox28, ComboBox29}
+        Dim Types() As ComboBox = {ComboBox30, ComboBox31, ComboBox32}
+        Dim Ranges() As ComboBox = {ComboBox33, ComboBox34, ComboBox35}
+        Dim Acts() As ComboBox = {ComboBox36, ComboBox37, ComboBox38}
+        Dim Delays() As TrackBar = {TrackBar135, TrackBar136, TrackBar137}
+        Dim Texts() As TextBox = {TextBox24, TextBox25, TextBox26}
+        Dim OldInput As Boolean = LoadInput
+        Dim n, First As Integer
+        LoadInput = False
+        Try
+            For k As Integer = 0 To 2
+                n = TabControl12.SelectedIndex * 3 + k + 1
+                First = 421 + CInt([Enum].Parse(GetType(Mod_ComProtocol.HGM_Config_Input), "开关量输入口" & n & "设置"))
+                Sets(k).SelectedIndex = Define.IndataConfig(First)
+                Sets(k).Tag = Sets(k).SelectedIndex
+                Types(k).SelectedIndex = Define.IndataConfig(First + 1)
+                Ranges(k).SelectedIndex = Define.IndataConfig(First + 2)
+                Acts(k).SelectedIndex = Define.IndataConfig(First + 3)
+                CompareSetValue(Delays(k), Define.IndataConfig(First + 4), First + 4)
+                ReadValue(Texts(k), n)
+            Next
+        Catch ex As Exception
+            MsgBox(Common.Info(ParaSet.info_Text.读取配置数据错误), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+        End Try
+        LoadInput = OldInput
+    End Sub
+    ''' <summary>
+    ''' Input delay in tenths of a second, written for the input the visible tab shows.
+    ''' </summary>
+    Private Sub TrackBarInputDelay_Scroll(sender As Object, e As EventArgs) Handles TrackBar135.ValueChanged, TrackBar136.ValueChanged, TrackBar137.ValueChanged
+        If LoadReady = False Then Exit Sub
+        Dim Delays() As TrackBar = {TrackBar135, TrackBar136, TrackBar137}
+        Dim Labels() As Label = {Label608, Label611, Label614}
+        Dim k As Integer = Array.IndexOf(Delays, sender)
+        Labels(k).Text = DisTime(Delays(k).Value, 0.1)
+        If LoadInput = True Then
+            Define.IndataConfig(421 + CInt([Enum].Parse(GetType(Mod_ComProtocol.HGM_Config_Input), "开关量输入口" & (TabControl12.SelectedIndex * 3 + k + 1) & "输入延时"))) = Delays(k).Value
+        End If
+    End Sub
+    ''' <summary>
+    ''' The programmable sensor's name (words 368-377) is encoded as an input label is: WriteValue
+    ''' fills input 1's string words, which are moved to 368 and then restored. txtSetfocus tells
+    ''' the write job to move the focus away first, so this runs before writing.
+    ''' </summary>
+    Private Sub TextBox1_GotFocus(sender As Object, e As EventArgs) Handles TextBox1.GotFocus
+        txtSetfocus = True
+    End Sub
+    Private Sub TextBox1_LostFocus(sender As Object, e As EventArgs) Handles TextBox1.LostFocus
+        txtSetfocus = False
+        If LoadReady = False Then Exit Sub
+        Dim First As Integer = 421 + CInt([Enum].Parse(GetType(Mod_ComProtocol.HGM_Config_Input), "开关量输入口1显示字符串1"))
+        Dim Saved(9) As UShort
+        Array.Copy(Define.IndataConfig, First, Saved, 0, 10)
+        WriteValue(TextBox1, 1)
+        Array.Copy(Define.IndataConfig, First, Define.IndataConfig, 368, 10)
+        Array.Copy(Saved, 0, Define.IndataConfig, First, 10)
     End Sub
 #End Region
 

@@ -215,6 +215,21 @@ Partial Public Class ConfigPanel
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The tab of TabControl14 picks the time-period slot that Label620 shows and the handlers above
+    ''' edit; TabControl15 does the same for the combination slot in Label599.
+    ''' </summary>
+    Private Sub TabControl14_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl14.SelectedIndexChanged
+        Label620.Text = TabControl14.SelectedIndex + 1
+        If LoadReady = False Then Exit Sub
+        ReadValueOutputTime(TabControl14.SelectedIndex + 1)
+    End Sub
+
+    Private Sub TabControl15_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl15.SelectedIndexChanged
+        Label599.Text = TabControl15.SelectedIndex + 1
+        ReadValueOutputCombin(TabControl15.SelectedIndex + 1)
+    End Sub
+
     '-------------------------------------------------------------------
     '    '密码锁
     Private Sub ReadValueModuleConfig()

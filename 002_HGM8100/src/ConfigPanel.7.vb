@@ -545,5 +545,107 @@ Partial Public Class ConfigPanel
         End If
     End Sub
 
+    ''' <summary>
+    ''' 下拉框存所选序号（索引见 Fun_Name_init）。可编程传感器类型决定其曲线下拉框的列表。
+    ''' </summary>
+    Private Sub ComboBoxMulti_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox10.SelectedIndexChanged, ComboBox11.SelectedIndexChanged, ComboBox12.SelectedIndexChanged, ComboBox13.SelectedIndexChanged, ComboBox14.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, _
+    ComboBox16.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox44.SelectedIndexChanged, ComboBox45.SelectedIndexChanged, ComboBox52.SelectedIndexChanged, ComboBox53.SelectedIndexChanged, _
+    ComboBox66.SelectedIndexChanged, ComboBox68.SelectedIndexChanged, ComboBox69.SelectedIndexChanged, ComboBox70.SelectedIndexChanged, ComboBox71.SelectedIndexChanged, ComboBox75.SelectedIndexChanged, ComboBox76.SelectedIndexChanged, ComboBox77.SelectedIndexChanged
+        If LoadReady = False Then Return
+        Dim ctl As ComboBox = sender
+        Dim Rows()() As Object = { _
+            New Object() {ComboBox10, 195}, New Object() {ComboBox11, 196}, New Object() {ComboBox12, 246}, New Object() {ComboBox13, 247}, _
+            New Object() {ComboBox14, 289}, New Object() {ComboBox15, 290}, New Object() {ComboBox18, 335}, New Object() {ComboBox16, 336}, New Object() {ComboBox17, 337}, _
+            New Object() {ComboBox44, 40}, New Object() {ComboBox45, 45}, New Object() {ComboBox68, 147}, New Object() {ComboBox69, 152}, New Object() {ComboBox77, 157}, _
+            New Object() {ComboBox70, 164}, New Object() {ComboBox71, 169}, New Object() {ComboBox52, 718}, New Object() {ComboBox53, 717}, New Object() {ComboBox66, 722}, _
+            New Object() {ComboBox75, 760}, New Object() {ComboBox76, 764}}
+        If ctl Is ComboBox18 Then
+            ComboBox16.Items.Clear()
+            Select Case ComboBox18.SelectedIndex
+                Case 2
+                    ComboBox16.Items.AddRange(Pressure_C)
+                Case 3
+                    ComboBox16.Items.AddRange(Percentage_C)
+                Case 4
+                    ComboBox16.Items.AddRange(Temp_Environment_C)
+                Case Else
+                    ComboBox16.Items.AddRange(Temperature_C)
+            End Select
+        End If
+        For Each Row() As Object In Rows
+            If Row(0) Is ctl Then IndataConfig(Row(1)) = ctl.SelectedIndex
+        Next
+    End Sub
+
+    '齿数、起动次数、多机通讯数量、按运行小时多机开机、调度开机/停机负载百分比
+    Private Sub NUDMultiValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown33.ValueChanged, NumericUpDown36.ValueChanged, NumericUpDown110.ValueChanged, NumericUpDown1.ValueChanged, HScrollBar13.ValueChanged, HScrollBar14.ValueChanged
+        If LoadReady = False Then Return
+        Select Case CType(sender, Control).Name
+            Case "NumericUpDown33"
+                IndataConfig(41) = NumericUpDown33.Value
+            Case "NumericUpDown36"
+                IndataConfig(73) = NumericUpDown36.Value
+            Case "NumericUpDown110"
+                IndataConfig(721) = NumericUpDown110.Value
+            Case "NumericUpDown1"
+                IndataConfig(714) = NumericUpDown1.Value
+            Case "HScrollBar13"
+                IndataConfig(719) = HScrollBar13.Value
+            Case "HScrollBar14"
+                IndataConfig(720) = HScrollBar14.Value
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' 配置 1-3 由 TabControl16 选页，每组 10 个字从 642 起：使能、市电/发电线制、市电/发电额定电压、
+    ''' 市电/发电额定频率(0.1Hz)、额定转速、额定电流、额定功率。
+    ''' </summary>
+    Private Sub TBMultiRated_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar147.ValueChanged, TrackBar148.ValueChanged, TrackBar149.ValueChanged, TrackBar150.ValueChanged, TrackBar151.ValueChanged, TrackBar152.ValueChanged, TrackBar157.ValueChanged, _
+    NumericUpDown146.ValueChanged, NumericUpDown147.ValueChanged, NumericUpDown148.ValueChanged, NumericUpDown155.ValueChanged, NumericUpDown156.ValueChanged, NumericUpDown157.ValueChanged, NumericUpDown158.ValueChanged, _
+    ComboBox73.SelectedIndexChanged, ComboBox74.SelectedIndexChanged, CheckBox58.CheckedChanged
+        If LoadReady = False Then Return
+        Dim Base As Integer = 642 + 10 * TabControl16.SelectedIndex
+        Dim tbs() As TrackBar = {TrackBar147, TrackBar149, TrackBar148, TrackBar150, TrackBar151, TrackBar152, TrackBar157}
+        Dim nuds() As NumericUpDown = {NumericUpDown146, NumericUpDown148, NumericUpDown147, NumericUpDown155, NumericUpDown156, NumericUpDown157, NumericUpDown158}
+        Dim labs() As Label = {Label664, Label673, Label667, Label676, Label679, Label684, Label687}
+        Dim units() As String = {"V", "V", "Hz", "Hz", "r/min", "A", "kW"}
+        Dim i As Integer
+        Select Case TypeName(sender)
+            Case "CheckBox"
+                Panel66.Enabled = CheckBox58.Checked
+                IndataConfig(Base) = IIf(CheckBox58.Checked, 1, 0)
+            Case "ComboBox"
+                IndataConfig(Base + IIf(sender Is ComboBox73, 1, 2)) = CType(sender, ComboBox).SelectedIndex
+            Case "NumericUpDown"
+                ' 频率框带一位小数，滑块以 0.1Hz 为单位
+                i = Array.IndexOf(nuds, sender)
+                tbs(i).Value = IIf(i = 2 Or i = 3, nuds(i).Value * 10, nuds(i).Value)
+            Case "TrackBar"
+                i = Array.IndexOf(tbs, sender)
+                If i = 2 Or i = 3 Then
+                    nuds(i).Value = tbs(i).Value / 10
+                    labs(i).Text = Format(tbs(i).Value / 10, "0.0") & units(i)
+                Else
+                    nuds(i).Value = tbs(i).Value
+                    labs(i).Text = tbs(i).Value & units(i)
+                End If
+                IndataConfig(Base + 3 + i) = tbs(i).Value
+        End Select
+    End Sub
+
+    Private Sub TabControl16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl16.Click
+        Dim Base As Integer = 642 + 10 * TabControl16.SelectedIndex
+        Dim tbs() As TrackBar = {TrackBar147, TrackBar149, TrackBar148, TrackBar150, TrackBar151, TrackBar152, TrackBar157}
+        Try
+            CompareSetValue(CheckBox58, IndataConfig(Base), Base)
+            ComboBox73.SelectedIndex = IndataConfig(Base + 1)
+            ComboBox74.SelectedIndex = IndataConfig(Base + 2)
+            For i As Integer = 0 To 6
+                CompareSetValue(tbs(i), IndataConfig(Base + 3 + i), Base + 3 + i)
+            Next
+        Catch ex As Exception
+            MsgBox(Info(ParaSet.info_Text.读取配置数据错误), MsgBoxStyle.Information, Info(ParaSet.info_Text.提示))
+        End Try
+    End Sub
 
 End Class
