@@ -1875,7 +1875,7 @@ Lab_Data_Err:
                     New Object() {TimingType_C, .ComboBox24}, New Object() {BoosterType_C, .ComboBox26}, _
                     New Object() {LoadActing_C, .ComboBox25, .ComboBox47}, _
                     New Object() {New String() {"全部开机", "按需求开机"}, .ComboBox52}, _
-                    New Object() {NotSyncActing_C, .ComboBox53}, New Object() {ComLessActing_C, .ComboBox66}, _
+                    New Object() {NotSyncActing_C, .ComboBox48}, New Object() {ComLessActing_C, .ComboBox53}, _
                     New Object() {EngineType_C, .ComboBox44}, _
                     New Object() {New String() {"不动作", "跳闸"}, .ComboBox70}, _
                     New Object() {ModComm_C, .ComboBox71}, _

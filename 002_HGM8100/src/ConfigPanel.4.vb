@@ -658,7 +658,35 @@ Partial Public Class ConfigPanel
             CType(Row(1), NumericUpDown).Value = dev.Value
         End If
         ' 下限可为负的滑块（温度）按 16 位补码存放
-        IndataConfig(Row(3)) = Cuint16(dev.Value)
+        IndataConfig(SensorSlot(Row(3))) = Cuint16(dev.Value)
+    End Sub
+    ''' <summary>
+    ''' 可编程传感器 1、2 由 TabControl1 选页：传感器 2 的 43 个字紧接在传感器 1（335-377）之后。
+    ''' </summary>
+    Private Function SensorSlot(ByVal Index As Integer) As Integer
+        If Index >= 335 And Index <= 377 Then Return Index + 43 * TabControl1.SelectedIndex
+        Return Index
+    End Function
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        Dim Checks() As CheckBox = {CheckBox44, CheckBox45, CheckBox46, CheckBox47}
+        Dim Bars() As TrackBar = {TrackBar124, TrackBar125, TrackBar126, TrackBar127, TrackBar128, TrackBar129, TrackBar130, TrackBar131, TrackBar132, TrackBar133}
+        Dim Words() As Integer = {339, 340, 342, 343, 345, 346, 347, 349, 350, 351}
+        Dim Flags() As Integer = {338, 341, 344, 348}
+        If Not LoadReady Then Exit Sub
+        Try
+            ComboBox18.SelectedIndex = IndataConfig(SensorSlot(335))
+            ComboBox16.SelectedIndex = IndataConfig(SensorSlot(336))
+            ComboBox17.SelectedIndex = IndataConfig(SensorSlot(337))
+            For i As Integer = 0 To 3
+                CompareSetValue(Checks(i), IndataConfig(SensorSlot(Flags(i))), SensorSlot(Flags(i)))
+            Next
+            For i As Integer = 0 To 9
+                CompareSetValue(Bars(i), IndataConfig(SensorSlot(Words(i))), SensorSlot(Words(i)))
+            Next
+            TextBox1.Text = Get_Word(SensorSlot(368))
+        Catch ex As Exception
+            MsgBox(Common.Info(ParaSet.info_Text.读取配置数据错误), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+        End Try
     End Sub
 
     ''' <summary>
@@ -682,7 +710,7 @@ Partial Public Class ConfigPanel
         For Each Row() As Object In Rows
             If Row(0) Is Dev Then
                 CType(Row(1), Control).Enabled = Dev.Checked
-                IndataConfig(Row(2)) = IIf(Dev.Checked, 1, 0)
+                IndataConfig(SensorSlot(Row(2))) = IIf(Dev.Checked, 1, 0)
             End If
         Next
     End Sub
@@ -702,8 +730,8 @@ Partial Public Class ConfigPanel
         Curve_Caption = Captions(Group).Text & " " & Curve_CommBox.Text
         ReDim DisCurve.Points(7)
         For i As Integer = 0 To 7
-            DisCurve.Points(i).X = Cint16(IndataConfig(Points(Group) + i))
-            DisCurve.Points(i).Y = Cint16(IndataConfig(Points(Group) + 8 + i))
+            DisCurve.Points(i).X = Cint16(IndataConfig(SensorSlot(Points(Group)) + i))
+            DisCurve.Points(i).Y = Cint16(IndataConfig(SensorSlot(Points(Group)) + 8 + i))
         Next
         Dim Frm As New Form
         Frm.Text = Curve_Caption

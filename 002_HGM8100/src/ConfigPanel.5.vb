@@ -610,7 +610,7 @@ Partial Public Class ConfigPanel
         End If
     End Sub
     ''' <summary>
-    ''' The programmable sensor's name (words 368-377) is encoded as an input label is: WriteValue
+    ''' The programmable sensor's name (words 368-377, or 411-420 for sensor 2) is encoded as an input label is: WriteValue
     ''' fills input 1's string words, which are moved to 368 and then restored. txtSetfocus tells
     ''' the write job to move the focus away first, so this runs before writing.
     ''' </summary>
@@ -624,7 +624,7 @@ Partial Public Class ConfigPanel
         Dim Saved(9) As UShort
         Array.Copy(Define.IndataConfig, First, Saved, 0, 10)
         WriteValue(TextBox1, 1)
-        Array.Copy(Define.IndataConfig, First, Define.IndataConfig, 368, 10)
+        Array.Copy(Define.IndataConfig, First, Define.IndataConfig, SensorSlot(368), 10)
         Array.Copy(Saved, 0, Define.IndataConfig, First, 10)
     End Sub
 #End Region

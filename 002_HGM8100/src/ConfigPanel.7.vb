@@ -550,14 +550,14 @@ Partial Public Class ConfigPanel
     ''' </summary>
     Private Sub ComboBoxMulti_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox10.SelectedIndexChanged, ComboBox11.SelectedIndexChanged, ComboBox12.SelectedIndexChanged, ComboBox13.SelectedIndexChanged, ComboBox14.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, _
     ComboBox16.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox44.SelectedIndexChanged, ComboBox45.SelectedIndexChanged, ComboBox52.SelectedIndexChanged, ComboBox53.SelectedIndexChanged, _
-    ComboBox66.SelectedIndexChanged, ComboBox68.SelectedIndexChanged, ComboBox69.SelectedIndexChanged, ComboBox70.SelectedIndexChanged, ComboBox71.SelectedIndexChanged, ComboBox75.SelectedIndexChanged, ComboBox76.SelectedIndexChanged, ComboBox77.SelectedIndexChanged
+    ComboBox68.SelectedIndexChanged, ComboBox69.SelectedIndexChanged, ComboBox70.SelectedIndexChanged, ComboBox71.SelectedIndexChanged, ComboBox75.SelectedIndexChanged, ComboBox76.SelectedIndexChanged, ComboBox77.SelectedIndexChanged
         If LoadReady = False Then Return
         Dim ctl As ComboBox = sender
         Dim Rows()() As Object = { _
             New Object() {ComboBox10, 195}, New Object() {ComboBox11, 196}, New Object() {ComboBox12, 246}, New Object() {ComboBox13, 247}, _
             New Object() {ComboBox14, 289}, New Object() {ComboBox15, 290}, New Object() {ComboBox18, 335}, New Object() {ComboBox16, 336}, New Object() {ComboBox17, 337}, _
             New Object() {ComboBox44, 40}, New Object() {ComboBox45, 45}, New Object() {ComboBox68, 147}, New Object() {ComboBox69, 152}, New Object() {ComboBox77, 157}, _
-            New Object() {ComboBox70, 164}, New Object() {ComboBox71, 169}, New Object() {ComboBox52, 718}, New Object() {ComboBox53, 717}, New Object() {ComboBox66, 722}, _
+            New Object() {ComboBox70, 164}, New Object() {ComboBox71, 169}, New Object() {ComboBox52, 718}, New Object() {ComboBox53, 722}, _
             New Object() {ComboBox75, 760}, New Object() {ComboBox76, 764}}
         If ctl Is ComboBox18 Then
             ComboBox16.Items.Clear()
@@ -573,12 +573,12 @@ Partial Public Class ConfigPanel
             End Select
         End If
         For Each Row() As Object In Rows
-            If Row(0) Is ctl Then IndataConfig(Row(1)) = ctl.SelectedIndex
+            If Row(0) Is ctl Then IndataConfig(SensorSlot(Row(1))) = ctl.SelectedIndex
         Next
     End Sub
 
-    '齿数、起动次数、多机通讯数量、按运行小时多机开机、调度开机/停机负载百分比
-    Private Sub NUDMultiValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown33.ValueChanged, NumericUpDown36.ValueChanged, NumericUpDown110.ValueChanged, NumericUpDown1.ValueChanged, HScrollBar13.ValueChanged, HScrollBar14.ValueChanged
+    '齿数、起动次数、多机通讯数量、按运行小时多机开机、调度开机/停机负载百分比、同步正/负频差
+    Private Sub NUDMultiValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown33.ValueChanged, NumericUpDown36.ValueChanged, NumericUpDown110.ValueChanged, NumericUpDown1.ValueChanged, HScrollBar13.ValueChanged, HScrollBar14.ValueChanged, HScrollBar2.ValueChanged, HScrollBar3.ValueChanged
         If LoadReady = False Then Return
         Select Case CType(sender, Control).Name
             Case "NumericUpDown33"
@@ -593,6 +593,10 @@ Partial Public Class ConfigPanel
                 IndataConfig(719) = HScrollBar13.Value
             Case "HScrollBar14"
                 IndataConfig(720) = HScrollBar14.Value
+            Case "HScrollBar2"
+                IndataConfig(674) = HScrollBar2.Value
+            Case "HScrollBar3"
+                IndataConfig(675) = HScrollBar3.Value
         End Select
     End Sub
 
