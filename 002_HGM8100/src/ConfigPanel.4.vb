@@ -509,7 +509,7 @@ Partial Public Class ConfigPanel
     ''' <summary>
     ''' 滑块、数值框、显示标签、配置索引与显示方式一一对应（索引见 Fun_Name_init）。显示方式：T 时间，
     ''' V1/F2 市电额定电压/频率的百分比，V87 发电额定电压的百分比，C 温度，P 压力，% 百分比，
-    ''' V 电压，DV 0.1V（数值框一位小数），N 数值。
+    ''' V 电压，DV 0.1V（其数值框一位小数，由 NUDMultiEngineMulti 换算），N 数值。
     ''' </summary>
     Private Function SliderRow(ByVal dev As Control) As Object()
         Dim Rows()() As Object = { _
@@ -609,12 +609,7 @@ Partial Public Class ConfigPanel
         If Not LoadReady Then Exit Sub
         Dim Row() As Object = SliderRow(sender)
         Dim dev As NumericUpDown = sender
-        ' 一位小数的数值框对应的滑块以 0.1 为单位
-        If Row(4) = "DV" Then
-            CType(Row(0), TrackBar).Value = dev.Value * 10
-        Else
-            CType(Row(0), TrackBar).Value = dev.Value
-        End If
+        CType(Row(0), TrackBar).Value = dev.Value
     End Sub
     Private Sub TBMultiCommon_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBar7.ValueChanged, TrackBar8.ValueChanged, TrackBar9.ValueChanged, TrackBar10.ValueChanged, TrackBar11.ValueChanged, TrackBar12.ValueChanged, TrackBar13.ValueChanged, TrackBar14.ValueChanged, _
     TrackBar15.ValueChanged, TrackBar16.ValueChanged, TrackBar17.ValueChanged, TrackBar18.ValueChanged, TrackBar19.ValueChanged, TrackBar20.ValueChanged, TrackBar21.ValueChanged, TrackBar22.ValueChanged, _
