@@ -146,6 +146,7 @@ Partial Class SoftConfig
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox3)
         Me.Size = New System.Drawing.Size(1000, 600)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Name = "SoftConfig"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
