@@ -371,12 +371,116 @@ Partial Public Class Frm_Main
       DBSelect("select * from DataReport order by 记录编号")
    End Sub
 
+   '--------记录机组当前状态：轮询所得读数与公共报警位---------
    Private Sub add_State_Record()
-
+      Dim f As Integer = 100, pf As Integer = 1000
+      ' 频率、功率因数的倍率同Monitor显示：HGM8110/8120为0.1Hz、两位小数
+      If Connect_ConType = ConType.HGM8110A Or Connect_ConType = ConType.HGM8120A Or Connect_ConType = ConType.HGM8110B Or Connect_ConType = ConType.HGM8120B Then
+         f = 10 : pf = 100
+      End If
+      ' 状态取BitData(0)的公共报警位（GetActionName(0~4)），重者优先；只有公共报警时记为指示报警
+      If BitDataN(0, 3) Then
+         StrModuleState = "跳闸停机"
+      ElseIf BitDataN(0, 1) Then
+         StrModuleState = "停机报警"
+      ElseIf BitDataN(0, 4) Then
+         StrModuleState = "跳闸不停机"
+      ElseIf BitDataN(0, 2) Then
+         StrModuleState = "警告报警"
+      ElseIf BitDataN(0, 0) Then
+         StrModuleState = "指示报警"
+      Else
+         StrModuleState = "机组正常"
+      End If
+      Dim values() As Object = {ModAddr, StrModuleState, Format$(Now, "yy-MM-dd HH:mm:ss"), _
+         RealTimeData(27), RealTimeData(28), RealTimeData(29), RealTimeData(30), RealTimeData(31), RealTimeData(32), _
+         RealTimeData(36) / f, RealTimeData(47) / 10, RealTimeData(48) / 10, RealTimeData(49) / 10, _
+         ((CInt(RealTimeData(62)) << 16) + RealTimeData(61)) / 10, Cint16(RealTimeData(82)) / pf}
+      Using conn As Mono.Data.Sqlite.SqliteConnection = OpenStateDB()
+         Dim cmd As New Mono.Data.Sqlite.SqliteCommand("insert into DataReport (机组编号, 运行状态, 数据日期, 发电Uab, 发电Ubc, 发电Uca, 发电Ua, 发电Ub, 发电Uc, 发电频率, 电流Ia, 电流Ib, 电流Ic, 总有功功率, 功率因数) " & _
+            "values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14)", conn)
+         For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, values(i))
+         Next
+         cmd.ExecuteNonQuery()
+      End Using
    End Sub
 
+   '--------执行查询，结果显示在DataGridView3---------
    Private Sub DBSelect(ByVal sql As String)
+      Dim table As New DataTable
+      Using conn As Mono.Data.Sqlite.SqliteConnection = OpenStateDB()
+         Dim adapter As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
+         adapter.Fill(table)
+      End Using
+      DataGridView3.DataSource = table
+   End Sub
 
+   ' 数据库文件在程序目录；不存在时新建并按DataReport.sql建表
+   Private Function OpenStateDB() As Mono.Data.Sqlite.SqliteConnection
+      Dim file As String = System.IO.Path.Combine(Application.StartupPath, "DataReport.db")
+      Dim isNew As Boolean = Not System.IO.File.Exists(file)
+      OpenStateDB = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+      OpenStateDB.Open()
+      If isNew Then
+         Dim cmd As New Mono.Data.Sqlite.SqliteCommand(System.IO.File.ReadAllText(System.IO.Path.Combine(Application.StartupPath, "DataReport.sql")), OpenStateDB)
+         cmd.ExecuteNonQuery()
+      End If
+   End Function
+
+   '--------查询类别：机组状态时列出Button12_Click的六种状态---------
+   Private Sub ComboBox127_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox127.Click, ComboBox127.SelectedIndexChanged
+      ' 单击而类别未变时不动ComboBox128
+      If ComboBox127.SelectedIndex = 2 Then
+         If ComboBox128.Items.Count = 0 Then
+            ComboBox128.Items.AddRange(New Object() {"机组正常", "警告报警", "停机报警", "跳闸停机", "跳闸不停机", "指示报警"})
+            ComboBox128.SelectedIndex = 0
+         End If
+      ElseIf ComboBox128.Items.Count > 0 Then
+         ComboBox128.Items.Clear()
+         ComboBox128.Text = ""
+      End If
+   End Sub
+
+   ' 记录编号、机组编号只收数字；机组状态只从列表选
+   Private Sub ComboBox128_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ComboBox128.KeyPress
+      If ComboBox127.SelectedIndex = 2 Or (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> vbBack) Then
+         e.Handled = True
+      End If
+   End Sub
+
+   '--------自动记录：勾选CheckBox153后每隔DateTimePicker1所示时分秒记录一次---------
+   Private NextStateTime As Date
+
+   Private Sub CheckBox153_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox153.CheckedChanged, DateTimePicker1.ValueChanged
+      NextStateTime = Now.Add(DateTimePicker1.Value.TimeOfDay)
+   End Sub
+
+   Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+      If CheckBox153.Checked And Now >= NextStateTime Then
+         add_State_Record()
+         NextStateTime = Now.Add(DateTimePicker1.Value.TimeOfDay)
+      End If
+   End Sub
+
+   '--------打印：显示中的记录经Excel写入State_Print.xls，再在打印窗体中显示---------
+   Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+      Dim file As String = Application.StartupPath & "\State_Print.xls"
+      FileCopy(Application.StartupPath & "\State_Print_Mod.xls", file)
+      excelapp = New Excel.ApplicationClass
+      excelworkbook = excelapp.Workbooks.Open(file)
+      excelsheet = excelworkbook.Sheets(1)
+      For j As Integer = 0 To DataGridView3.Columns.Count - 1
+         excelsheet.Cells(1, j + 1) = DataGridView3.Columns(j).HeaderText
+         For i As Integer = 0 To DataGridView3.Rows.Count - 1
+            excelsheet.Cells(i + 2, j + 1) = DataGridView3.Rows(i).Cells(j).Value
+         Next
+      Next
+      excelworkbook.Save()
+      excelworkbook.Close()
+      excelapp = Nothing
+      Dim frm As New State_Print
+      frm.Show(Me)
    End Sub
 
 #End Region

@@ -20,7 +20,13 @@ Partial Public Class State_Print
     End Sub
 
     Private Sub State_Print_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' 显示主窗体记录表中的记录（打印文件State_Print.xls已按同样内容写好）
+        Dim grid As New DataGridView
+        grid.Dock = DockStyle.Fill
+        grid.ReadOnly = True
+        grid.AllowUserToAddRows = False
+        grid.DataSource = CType(Owner, Frm_Main).DataGridView3.DataSource
+        Me.Controls.Add(grid)
     End Sub
 
 
