@@ -216,6 +216,7 @@ Partial Public Class Frm_Main
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' 配置页的按钮显示或收起配置工具栏（换页时工具栏隐藏）
         ToolStrip1.Visible = Not ToolStrip1.Visible
+        ToolStrip1.BringToFront()
     End Sub
 
 End Class
