@@ -7,7 +7,8 @@ Public Class ConfigPanelTests
         ReadInitValue()
         Work()
         configP = New ConfigPanel
-        Dim Host As New Form
+        Dim Host As TabPage = HGM8100.My.MyProject.Forms.Frm_Main.TabPage5    '如程序一样放在第5页
+        Host.Controls.Clear()
         Host.Controls.Add(configP)
         ' 页签只在有窗口句柄后才报告切换
         Host.CreateControl()
