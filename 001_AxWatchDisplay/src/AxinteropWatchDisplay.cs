@@ -203,6 +203,14 @@ namespace AxWatchDisplay
             }
         }
 
+        /// <summary>
+        /// A gauge has no mnemonic; Mono's AxHost throws here, so the character goes on to the form.
+        /// </summary>
+        protected override bool ProcessMnemonic(char charCode)
+        {
+            return false;
+        }
+
         protected override void AttachInterfaces()
         {
             try

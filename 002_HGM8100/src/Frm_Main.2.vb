@@ -30,10 +30,14 @@ Partial Public Class Frm_Main
                     Exit Sub
                 End If
                 ' SC_MOVE = &HF010, HTCAPTION = 2 
-                ReleaseCapture()
-                ' &HF012 is SC_MOVE (&HF010) plus HTCAPTION (2), so the form moves as if its title
-                ' bar were dragged; ReleaseCapture first lets the system take the mouse.
-                SendMessage(Me.Handle.ToInt64(), WM_SYSCOMMAND, &HF012, 0)
+                Try
+                    ReleaseCapture()
+                    ' &HF012 is SC_MOVE (&HF010) plus HTCAPTION (2), so the form moves as if its title
+                    ' bar were dragged; ReleaseCapture first lets the system take the mouse.
+                    SendMessage(Me.Handle.ToInt64(), WM_SYSCOMMAND, &HF012, 0)
+                Catch ex As EntryPointNotFoundException
+                    ' No user32 here: the drag is Windows' own, so the press does nothing.
+                End Try
             End If
         End If
     End Sub

@@ -119,6 +119,6 @@ Partial Public Class Frm_Main
 
     '模块通信地址
     Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.TextChanged
-        ModAddr = Val(ComboBox2.Text)
+        Byte.TryParse(ComboBox2.Text, ModAddr)
     End Sub
 End Class

@@ -58,4 +58,15 @@ Public Class MonitorTests
         Assert.Equal(70, WatchRange(1, Range.AC_Freq))
         Assert.Equal(DataName(1, EngineDispNum(0)), CType(WatchEngine(0).FindForm(), Frm_Main).Label19.Text)
     End Sub
+
+    <Fact>
+    Public Sub TypedCharacterPassesTheGaugesOfTheMainForm()
+        PrepareStartupPath("模块=HGM8150" & vbCrLf)
+        ReadInitValue()
+        Work()
+        Dim main As Frm_Main = HGM8100.My.MyProject.Forms.Frm_Main
+        main.CreateControl()
+        Dim processDialogChar = GetType(Form).GetMethod("ProcessDialogChar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.False(CBool(processDialogChar.Invoke(main, {"5"c})))     '仪表没有助记符，字符交给窗体
+    End Sub
 End Class
