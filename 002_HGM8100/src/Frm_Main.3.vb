@@ -36,6 +36,8 @@ Partial Public Class Frm_Main
       ' Nothing is polled until Timer_Frm is set by a tab change or a configuration read or write
       ' is pending. The panels above are still created on the first tick.
       If Timer_Frm = False And ComCmd.RConfig = False And ComCmd.WConfig = False Then Exit Sub
+      ' 未勾选自动连接串口时，在第7页选了端口才开始通讯
+      If BAutoCom = 0 And ConfigS.Comb_COM.SelectedItem Is Nothing Then Exit Sub
       ' The timer is stopped while HGM_Main and the display update run. It restarts at the end, so
       ' each interval counts from the end of the previous poll and any new Interval takes effect
       ' on Start.
@@ -51,6 +53,9 @@ Partial Public Class Frm_Main
          Button3.Enabled = False
          ToolStripButton16.Enabled = False
          ToolStripButton17.Enabled = False
+         PictureBox3.BackColor = Color.Red
+         Label18.ForeColor = Color.Red
+         Label18.Text = Info(ParaSet.info_Text.通讯失败)
 
          Date_Label.Text = "XX-XX-XX"
          Time_Label.Text = "XX:XX:XX"

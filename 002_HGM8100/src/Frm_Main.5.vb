@@ -154,8 +154,8 @@ Partial Public Class Frm_Main
                 ModUb = (ModConfig(736) / Math.Sqrt(ModConfig(736) ^ 2 + ModConfig(737) ^ 2))
                 If (ModConfig(736) ^ 2 / ModUb ^ 2 - ModConfig(736) ^ 2 <> 0) And ModUb <> 0 Then ModWb = Math.Sqrt(ModConfig(736) ^ 2 / ModUb ^ 2 - ModConfig(736) ^ 2)
             End If
-            Me.Label65.Text = Format(HScrollBar6.Value / 10, "###0.0") & "%(" & Format(ModConfig(736) * Me.HScrollBar6.Value / 1000, "0.0") & " KW)"
-            Me.Label73.Text = Format(Me.HScrollBar8.Value / 10, "###0.0") & "%(" & Format(ModConfig(736) * Me.HScrollBar8.Value / 1000, "0.0") & "KW)"
+            Me.Label65.Text = Format(HScrollBar14.Value / 10, "###0.0") & "%(" & Format(ModConfig(736) * Me.HScrollBar14.Value / 1000, "0.0") & " KW)"
+            Me.Label73.Text = Format(Me.HScrollBar16.Value / 10, "###0.0") & "%(" & Format(ModConfig(736) * Me.HScrollBar16.Value / 1000, "0.0") & "KW)"
             ' CommanSub takes reactive (WuGong) first and active (YouGong) second.
             CommanSub(ModConfig(737), ModConfig(736))
         End If
@@ -443,14 +443,16 @@ Partial Public Class Frm_Main
     '把控制器的值（第3步在本页读入JZCSData，4300起）显示到滑块和标签上
     Private Sub TmrSyn_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrSyn.Tick
         Dim Bars() As HScrollBar = SyncBars()
-        Dim Lbls() As Label = {Label64, Label59, Label43, Label61, Label45, Label55, Label50, Label36, Label33, Label49, Label53, Label34, Label40}
-        Dim Divs() As Integer = {100, 1, 1, 1, 1, 100, 100, 100, 100, 10, 1, 10, 1}
-        Dim Units() As String = {"Hz", "%", "%", "%", "%", "Hz", "s", "Hz", "s", " %", " %", " %", " %"}
+        Dim Lbls() As Label = {Label64, Label59, Label43, Label61, Label45, Label55, Label50, Label36, Label33, Label49, Label53, Label34, Label40, _
+            Label75, Label79, Label82, Label84, Label86, Label87, Label92, Label94, Label96, Label98, Label103, Label104, Label106, Label107, Label122, Label124}
+        '增益、稳定度为%，不工作区为0.1 %，继电器稳定、响应为0.01（同TabPage15）；AVR、GOV输出中心与范围为原值
+        Dim Divs() As Integer = {100, 1, 1, 1, 1, 100, 100, 100, 100, 10, 1, 10, 1, 1, 1, 1, 100, 10, 100, 1, 10, 100, 100, 1, 1, 1, 1, 1, 1}
+        Dim Units() As String = {"Hz", "%", "%", "%", "%", "Hz", "s", "Hz", "s", " %", " %", " %", " %", "%", "%", " %", "Hz", " %", "s", " %", " %", "Hz", "s", "%", "%", "", "", "", ""}
         Dim i As Integer
         If Connect_ConType <> ConType.HGM8150 Then Exit Sub
         For i = 0 To Bars.Length - 1
             Bars(i).Value = Math.Max(Bars(i).Minimum, Math.Min(Bars(i).Maximum, CInt(JZCSData(SyncRegs(i)))))
-            If i <= 12 Then Lbls(i).Text = Format(Bars(i).Value / Divs(i), IIf(Divs(i) = 1, "0", IIf(Divs(i) = 10, "0.0", "0.00"))) & Units(i)
+            Lbls(i).Text = Format(Bars(i).Value / Divs(i), IIf(Divs(i) = 1, "0", IIf(Divs(i) = 10, "0.0", "0.00"))) & Units(i)
         Next
         SyncHScrollChangeFlag = True
         '负载设定（4340、4351~4354）只在进入页面时装入一次，之后由Button9/10/11/15写入

@@ -6,7 +6,7 @@ Partial Public Class Frm_Main
         ReadInitValue()
         Work()
         ConfigS.Comb_COM.Items.AddRange(System.IO.Ports.SerialPort.GetPortNames)
-        ConfigS.Comb_COM.SelectedItem = InitValue(2)   '端口
+        If BAutoCom = 1 Then ConfigS.Comb_COM.SelectedItem = InitValue(2)   '端口：勾选了自动连接串口才连上次的口
         Dim MyM As New Monitor
         MyM.Dock = DockStyle.Fill
         TabPage2.Controls.Add(MyM)
@@ -19,6 +19,7 @@ Partial Public Class Frm_Main
         If Val(InitValue(1)) = 1 Then 中文ToolStripMenuItem_Click(EnglishToolStripMenuItem, e)  '语言
         Change_Interface(ControlType)
         select_MenuItem(ControlType)
+        Button6.Visible = False     '配置工具栏按钮只在第5页显示（TabControl1_Click）
         TmrMain.Enabled = True
         TmrPCTime.Enabled = True
     End Sub

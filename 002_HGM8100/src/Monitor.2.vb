@@ -259,20 +259,20 @@ Partial Public Class Monitor
             ' bit 44.7 takes priority as "no mains" before the other bits of word 44 are scanned.
             If BitDataN(43, 0) = True And BitDataN(44, 0) = False Then
                 '市电正常
-                Label6.Text = GetActionName(688) : ChangeText(Label6)
+                Label6.Text = GetActionName(672) : ChangeText(Label6)
             Else
                 If BitDataN(44, 7) = True Then
                     Label6.Text = "无市电"
                 Else
                     ' The first set bit from 1 to 15 of word 44 is named through JianKong45. Each
-                    ' clear bit before it writes the text for 704, so if no bit is set the label
+                    ' clear bit before it writes the text for 688, so if no bit is set the label
                     ' ends with that text. Bit 0 is not checked here.
                     For ll = 1 To 15
                         If BitDataN(44, ll) = True Then
                             Label6.Text = System.Enum.GetName(GetType(JianKong45), CType(ll, JianKong45))
                             Exit For
                         Else
-                            Label6.Text = GetActionName(704)
+                            Label6.Text = GetActionName(688)
                         End If
                     Next
                 End If
@@ -280,7 +280,7 @@ Partial Public Class Monitor
             End If
             If BitDataN(43, 2) = True Then
                 '发电正常
-                Label4.Text = GetActionName(690)
+                Label4.Text = GetActionName(674)
             Else
                 Label4.Text = "发电异常"
             End If
@@ -367,12 +367,12 @@ Partial Public Class Monitor
                 End If
             End If
             If BitDataN(43, 1) = True Then
-                Label10.Text = GetActionName(689) : ChangeText(Label10)
+                Label10.Text = GetActionName(673) : ChangeText(Label10)
             Else
                 Label10.Text = "市电分闸" : ChangeText(Label10)
             End If
             If BitDataN(43, 3) = True Then
-                Label18.Text = GetActionName(691)
+                Label18.Text = GetActionName(675)
             Else
                 Label18.Text = "发电分闸"
             End If

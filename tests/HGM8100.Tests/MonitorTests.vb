@@ -13,6 +13,22 @@ Public Class MonitorTests
         End Using
     End Sub
 
+    ' 第0页 Monitor 的刷新（TmrDisplay）按控制器的状态位命名市电与发电的状态
+    <Fact>
+    Public Sub MonitorNamesMainsAndGeneratorStatesFromTheControllersBits()
+        Using ctl As New StandInController("HGM8130")
+            Connect(ctl)
+            Timer_Num = 1
+            Dim mon As New Monitor
+            mon.CreateControl()
+            GetType(Monitor).GetMethod("TmrDisplay_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mon, {mon, EventArgs.Empty})
+            Assert.Equal("市电正常", mon.Label6.Text)
+            Assert.Equal("市电分闸", mon.Label10.Text)
+            Assert.Equal("发电正常", mon.Label4.Text)
+            Assert.Equal("发电合闸", mon.Label18.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TemperaturePressurePowerAndFrequencyFollowUnitsSignAndModel()
         PrepareStartupPath("模块=HGM8110A" & vbCrLf)

@@ -9,6 +9,31 @@ Public Class ProtocolTests
         End Using
     End Sub
 
+    ' 主定时器的轮询：控制器不在时标题栏显示通讯失败，回来后又显示通讯正常
+    <Fact>
+    Public Sub HeaderShowsALostLinkAndItsReturn()
+        Dim main As Frm_Main = HGM8100.My.MyProject.Forms.Frm_Main
+        Dim tick = Sub() GetType(Frm_Main).GetMethod("TmrMain_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main, EventArgs.Empty})
+        Using ctl As New StandInController("HGM8150")
+            Connect(ctl)
+            If main.TabPage2.Controls.Count = 0 Then main.TabPage2.Controls.Add(New Monitor)   'Change_Interface 要求第2页上有 Monitor
+            ctl.Pause(True)
+            For i As Integer = 1 To 12
+                tick()
+                If ComData_Err Then Exit For
+            Next
+            Dim lost As String = main.Label18.Text
+            ctl.Pause(False)
+            Assert.Equal(Info(ParaSet.info_Text.通讯失败), lost)
+            For i As Integer = 1 To 12
+                tick()
+                If main.Label18.Text = "通讯正常" Then Exit For
+            Next
+            main.TmrMain.Stop()
+            Assert.Equal("通讯正常", main.Label18.Text)
+        End Using
+    End Sub
+
     ' 一对伪终端：程序开 a 端，测试在 b 端扮演设备
     Private Function OpenPtyPair(ByRef dev As IO.Ports.SerialPort) As Process
         Dim a As String = "/tmp/proto_a" & Process.GetCurrentProcess.Id, b As String = "/tmp/proto_b" & Process.GetCurrentProcess.Id

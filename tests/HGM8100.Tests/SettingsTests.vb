@@ -84,4 +84,28 @@ Public Class SettingsTests
             Assert.Equal(1, CInt(Stop_bit))
         End Using
     End Sub
+
+    ' 程序启动（Frm_Main_Load）与主定时器的轮询：只有勾选了自动连接串口才连 Init.ini 的端口
+    <Fact>
+    Public Sub StartConnectsToTheSavedPortOnlyWithAutoConnect()
+        Using ctl As New StandInController()
+            For Each auto As Byte In {0, 1}
+                Start("模块=HGM8150" & vbCrLf & "语言=0" & vbCrLf & "端口=" & ctl.Port & vbCrLf)
+                BAutoCom = auto
+                SaveConfig()
+                If COM.IsOpen Then COM.Close()
+                ConfigS.Comb_COM.Items.Clear()
+                Dim run = Sub(handler As String) GetType(Frm_Main).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {Main, EventArgs.Empty})
+                run("Frm_Main_Load")
+                Main.TmrPCTime.Stop()
+                RealTimeData(169) = 0
+                For i As Integer = 1 To 4
+                    run("TmrMain_Tick")
+                Next
+                Main.TmrMain.Stop()
+                Assert.Equal(auto = 1, COM.IsOpen)
+                Assert.Equal(If(auto = 1, 8150, 0), CInt(RealTimeData(169)))
+            Next
+        End Using
+    End Sub
 End Class

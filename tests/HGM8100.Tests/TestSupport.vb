@@ -49,6 +49,11 @@ Friend Module TestSupport
             Next
         End Sub
 
+        ' 停住或放开连线（socat）：停住时端口还在，只是控制器不再回答
+        Public Sub Pause(ByVal paused As Boolean)
+            Process.Start("pkill", If(paused, "-STOP", "-CONT") & " -P " & Proc.Id).WaitForExit()
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
             If COM.IsOpen Then COM.Close()
             Process.Start("kill", "-TERM " & Proc.Id).WaitForExit()
