@@ -511,8 +511,8 @@ Partial Public Class ConfigPanel
     ''' V1/F2 市电额定电压/频率的百分比，V87 发电额定电压的百分比，C 温度，P 压力，% 百分比，
     ''' V 电压，DV 0.1V（其数值框一位小数，由 NUDMultiEngineMulti 换算），N 数值。
     ''' </summary>
-    Private Function SliderRow(ByVal dev As Control) As Object()
-        Dim Rows()() As Object = { _
+    Private Function SliderRows() As Object()()
+        Return New Object()() { _
             New Object() {TrackBar7, NumericUpDown8, Label33, 9, "V1"}, _
             New Object() {TrackBar8, NumericUpDown9, Label34, 10, "V1"}, _
             New Object() {TrackBar9, NumericUpDown10, Label35, 11, "T"}, _
@@ -593,7 +593,9 @@ Partial Public Class ConfigPanel
             New Object() {TrackBar131, NumericUpDown134, Label588, 349, "N"}, _
             New Object() {TrackBar132, NumericUpDown135, Label590, 350, "N"}, _
             New Object() {TrackBar133, NumericUpDown136, Label592, 351, "T"}}
-        For Each Row() As Object In Rows
+    End Function
+    Private Function SliderRow(ByVal dev As Control) As Object()
+        For Each Row() As Object In SliderRows()
             If Row(0) Is dev Or Row(1) Is dev Then Return Row
         Next
         Return Nothing
@@ -693,7 +695,15 @@ Partial Public Class ConfigPanel
     CheckBox54.CheckedChanged, CheckBox55.CheckedChanged, CheckBox56.CheckedChanged, CheckBox52.CheckedChanged, CheckBox59.CheckedChanged, CheckBox60.CheckedChanged
         If Not LoadReady Then Exit Sub
         Dim Dev As CheckBox = sender
-        Dim Rows()() As Object = { _
+        For Each Row() As Object In CheckRows()
+            If Row(0) Is Dev Then
+                CType(Row(1), Control).Enabled = Dev.Checked
+                IndataConfig(SensorSlot(Row(2))) = IIf(Dev.Checked, 1, 0)
+            End If
+        Next
+    End Sub
+    Private Function CheckRows() As Object()()
+        Return New Object()() { _
             New Object() {CheckBox4, Panel2, 8}, New Object() {CheckBox5, Panel3, 12}, New Object() {CheckBox6, Panel6, 16}, New Object() {CheckBox7, Panel7, 20}, _
             New Object() {CheckBox12, Panel12, 46}, New Object() {CheckBox13, Panel10, 61}, New Object() {CheckBox14, Panel11, 65}, New Object() {CheckBox15, Panel13, 52}, _
             New Object() {CheckBox16, Panel14, 49}, New Object() {CheckBox17, Panel28, 56}, New Object() {CheckBox18, Panel47, 69}, _
@@ -702,13 +712,7 @@ Partial Public Class ConfigPanel
             New Object() {CheckBox44, Panel39, 338}, New Object() {CheckBox45, Panel38, 341}, New Object() {CheckBox46, Panel40, 344}, New Object() {CheckBox47, Panel41, 348}, _
             New Object() {CheckBox53, Panel58, 143}, New Object() {CheckBox54, Panel61, 148}, New Object() {CheckBox50, Panel67, 153}, _
             New Object() {CheckBox52, NumericUpDown1, 713}, New Object() {CheckBox59, ComboBox75, 759}, New Object() {CheckBox60, ComboBox76, 763}}
-        For Each Row() As Object In Rows
-            If Row(0) Is Dev Then
-                CType(Row(1), Control).Enabled = Dev.Checked
-                IndataConfig(SensorSlot(Row(2))) = IIf(Dev.Checked, 1, 0)
-            End If
-        Next
-    End Sub
+    End Function
 
     ''' <summary>
     ''' 曲线按钮：记下所在组的传感器类型、标题与曲线下拉框，把该传感器的 8 个点（X 电阻在前、Y 值在后，

@@ -589,6 +589,7 @@ Partial Public Class ConfigPanel
                 Ranges(k).SelectedIndex = Define.IndataConfig(First + 2)
                 Acts(k).SelectedIndex = Define.IndataConfig(First + 3)
                 CompareSetValue(Delays(k), Define.IndataConfig(First + 4), First + 4)
+                TrackBarInputDelay_Scroll(Delays(k), EventArgs.Empty)
                 ReadValue(Texts(k), n)
             Next
         Catch ex As Exception

@@ -553,12 +553,6 @@ Partial Public Class ConfigPanel
     ComboBox68.SelectedIndexChanged, ComboBox69.SelectedIndexChanged, ComboBox70.SelectedIndexChanged, ComboBox71.SelectedIndexChanged, ComboBox75.SelectedIndexChanged, ComboBox76.SelectedIndexChanged, ComboBox77.SelectedIndexChanged
         If LoadReady = False Then Return
         Dim ctl As ComboBox = sender
-        Dim Rows()() As Object = { _
-            New Object() {ComboBox10, 195}, New Object() {ComboBox11, 196}, New Object() {ComboBox12, 246}, New Object() {ComboBox13, 247}, _
-            New Object() {ComboBox14, 289}, New Object() {ComboBox15, 290}, New Object() {ComboBox18, 335}, New Object() {ComboBox16, 336}, New Object() {ComboBox17, 337}, _
-            New Object() {ComboBox44, 40}, New Object() {ComboBox45, 45}, New Object() {ComboBox68, 147}, New Object() {ComboBox69, 152}, New Object() {ComboBox77, 157}, _
-            New Object() {ComboBox70, 164}, New Object() {ComboBox71, 169}, New Object() {ComboBox52, 718}, New Object() {ComboBox53, 722}, _
-            New Object() {ComboBox75, 760}, New Object() {ComboBox76, 764}}
         If ctl Is ComboBox18 Then
             ComboBox16.Items.Clear()
             Select Case ComboBox18.SelectedIndex
@@ -572,10 +566,18 @@ Partial Public Class ConfigPanel
                     ComboBox16.Items.AddRange(Temperature_C)
             End Select
         End If
-        For Each Row() As Object In Rows
+        For Each Row() As Object In ComboRows()
             If Row(0) Is ctl Then IndataConfig(SensorSlot(Row(1))) = ctl.SelectedIndex
         Next
     End Sub
+    Private Function ComboRows() As Object()()
+        Return New Object()() { _
+            New Object() {ComboBox10, 195}, New Object() {ComboBox11, 196}, New Object() {ComboBox12, 246}, New Object() {ComboBox13, 247}, _
+            New Object() {ComboBox14, 289}, New Object() {ComboBox15, 290}, New Object() {ComboBox18, 335}, New Object() {ComboBox16, 336}, New Object() {ComboBox17, 337}, _
+            New Object() {ComboBox44, 40}, New Object() {ComboBox45, 45}, New Object() {ComboBox68, 147}, New Object() {ComboBox69, 152}, New Object() {ComboBox77, 157}, _
+            New Object() {ComboBox70, 164}, New Object() {ComboBox71, 169}, New Object() {ComboBox52, 718}, New Object() {ComboBox53, 722}, _
+            New Object() {ComboBox75, 760}, New Object() {ComboBox76, 764}}
+    End Function
 
     '齿数、起动次数、多机通讯数量、按运行小时多机开机、调度开机/停机负载百分比、同步正/负频差
     Private Sub NUDMultiValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown33.ValueChanged, NumericUpDown36.ValueChanged, NumericUpDown110.ValueChanged, NumericUpDown1.ValueChanged, HScrollBar13.ValueChanged, HScrollBar14.ValueChanged, HScrollBar2.ValueChanged, HScrollBar3.ValueChanged
@@ -646,6 +648,7 @@ Partial Public Class ConfigPanel
             ComboBox74.SelectedIndex = IndataConfig(Base + 2)
             For i As Integer = 0 To 6
                 CompareSetValue(tbs(i), IndataConfig(Base + 3 + i), Base + 3 + i)
+                TBMultiRated_Scroll(tbs(i), EventArgs.Empty)
             Next
         Catch ex As Exception
             MsgBox(Info(ParaSet.info_Text.读取配置数据错误), MsgBoxStyle.Information, Info(ParaSet.info_Text.提示))

@@ -73,6 +73,29 @@ Public Class ConfigTests
         End Using
     End Sub
 
+    ' 滑块行（母排电压 idx 9）、使能选框（idx 12）与先装入的转速滑块（idx 42）的数字框都随读到的字
+    <Fact>
+    Public Sub ReadConfigShowsSliderRowsEnableBoxesAndNumberBoxes()
+        Using ctl As New StandInController("HGM8150")
+            Connect(ctl)
+            Assert.True(ReadWriteData(0, 6, 1009, 115))
+            Assert.True(ReadWriteData(0, 6, 1012, 0))
+            Assert.True(ReadWriteData(0, 6, 1202, 1800))
+            ReadConfigAsCase6()
+            Dim regs() As UInt16 = CType(IndataConfig.Clone(), UInt16())
+            Panel().ReadValueAll()
+            Assert.Equal(regs, IndataConfig)
+            Assert.Equal(115, configP.TrackBar7.Value)
+            Assert.Equal(115D, configP.NumericUpDown8.Value)
+            Assert.Equal("115%(" & CLng(IndataConfig(1) * 115 / 100) & "V)", configP.Label33.Text)
+            Assert.False(configP.CheckBox5.Checked)
+            Assert.False(configP.Panel3.Enabled)
+            Assert.Equal(1800, configP.TrackBar32.Value)
+            Assert.Equal(1800D, configP.NumericUpDown34.Value)
+            Assert.Equal("1800r/min", configP.Label174.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ValueChangedInThePanelIsWrittenAndReadBack()
         Using ctl As New StandInController("HGM8150")
@@ -153,12 +176,12 @@ Public Class ConfigTests
         ReadInitValue()
         Work()
         Panel()
-        IndataConfig(100) = 65535 : IndataConfig(200) = 65535 : IndataConfig(300) = 32768
+        IndataConfig(80) = 65535 : IndataConfig(200) = 65535 : IndataConfig(300) = 32768
         Dim saved() As UInt16 = CType(IndataConfig.Clone(), UInt16())
         Dim fn As String = Path.Combine(Path.GetTempPath(), "cfgcore.hgm")
         Main.SaveHgm(FreeFile(), fn)
         Dim lines() As String = File.ReadAllLines(fn)
-        Assert.EndsWith("=65535", lines(102))
+        Assert.EndsWith("=65535", lines(82))
         Assert.EndsWith("=-1", lines(202))
         Assert.EndsWith("=32768", lines(302))
         Array.Clear(IndataConfig, 0, IndataConfig.Length)
