@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NPOI.HSSF.UserModel
 
 ' 配置导出到Excel打印模板（J14）：经程序自己的ToolStripButton18_Click；保存对话框与随后的提示框由计时器代按
@@ -28,7 +27,7 @@ Public Class ExportTests
                              End Sub
         tmr.Start()
         Try
-            GetType(Frm_Main).GetMethod("ToolStripButton18_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm, EventArgs.Empty})
+            Raise(frm.ToolStripButton18, "OnClick", EventArgs.Empty)
         Finally
             tmr.Stop()
             Directory.SetCurrentDirectory(cwd)

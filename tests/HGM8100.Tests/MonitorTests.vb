@@ -21,7 +21,7 @@ Public Class MonitorTests
             Timer_Num = 1
             Dim mon As New Monitor
             mon.CreateControl()
-            GetType(Monitor).GetMethod("TmrDisplay_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mon, {mon, EventArgs.Empty})
+            Raise(mon.TmrDisplay, "OnTick", EventArgs.Empty)
             Assert.Equal("市电正常", mon.Label6.Text)
             Assert.Equal("市电分闸", mon.Label10.Text)
             Assert.Equal("发电正常", mon.Label4.Text)

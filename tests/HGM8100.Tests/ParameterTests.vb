@@ -9,10 +9,6 @@ Public Class ParameterTests
         End Get
     End Property
 
-    Private Shared Sub Raise(ByVal obj As Object, ByVal name As String, ByVal e As EventArgs)
-        obj.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(obj, New Object() {e})
-    End Sub
-
     ' 连接替身控制器；OperatePower=1，第5步不弹出InPW
     Private Shared Function Open() As StandInController
         Dim ctl As New StandInController("HGM8150")

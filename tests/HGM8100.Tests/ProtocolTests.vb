@@ -13,7 +13,7 @@ Public Class ProtocolTests
     <Fact>
     Public Sub HeaderShowsALostLinkAndItsReturn()
         Dim main As Frm_Main = HGM8100.My.MyProject.Forms.Frm_Main
-        Dim tick = Sub() GetType(Frm_Main).GetMethod("TmrMain_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main, EventArgs.Empty})
+        Dim tick = Sub() Raise(main.TmrMain, "OnTick", EventArgs.Empty)
         Using ctl As New StandInController("HGM8150")
             Connect(ctl)
             If main.TabPage2.Controls.Count = 0 Then main.TabPage2.Controls.Add(New Monitor)   'Change_Interface 要求第2页上有 Monitor

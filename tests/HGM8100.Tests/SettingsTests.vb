@@ -95,12 +95,11 @@ Public Class SettingsTests
                 SaveConfig()
                 If COM.IsOpen Then COM.Close()
                 ConfigS.Comb_COM.Items.Clear()
-                Dim run = Sub(handler As String) GetType(Frm_Main).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {Main, EventArgs.Empty})
-                run("Frm_Main_Load")
+                Raise(Main, "OnLoad", EventArgs.Empty)
                 Main.TmrPCTime.Stop()
                 RealTimeData(169) = 0
                 For i As Integer = 1 To 4
-                    run("TmrMain_Tick")
+                    Raise(Main.TmrMain, "OnTick", EventArgs.Empty)
                 Next
                 Main.TmrMain.Stop()
                 Assert.Equal(auto = 1, COM.IsOpen)

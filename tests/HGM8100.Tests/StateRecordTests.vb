@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NPOI.HSSF.UserModel
 
 ' 第3页状态记录（J29–J32）：经程序自己的按钮处理与add_State_Record/DBSelect，数据库为测试自己新建的DataReport.db
@@ -20,10 +19,6 @@ Public Class StateRecordTests
         Return New Frm_Main
     End Function
 
-    Private Shared Sub Click(ByVal frm As Frm_Main, ByVal handler As String)
-        GetType(Frm_Main).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm, EventArgs.Empty})
-    End Sub
-
     Private Shared Function Shown(ByVal frm As Frm_Main) As DataTable
         Return frm.DataGridView3.DataSource
     End Function
@@ -32,9 +27,9 @@ Public Class StateRecordTests
     Public Sub AddStoresTheControllerReadingsAndState()
         Using ctl As New StandInController("HGM8150")
             Dim frm As Frm_Main = NewForm(ctl)
-            Click(frm, "Button14_Click")
+            Raise(frm.Button14, "OnClick", EventArgs.Empty)
             BitData(0) = BitData(0) Or &H6        ' 公共停机报警与公共警告报警同时在：记重者
-            Click(frm, "Button14_Click")
+            Raise(frm.Button14, "OnClick", EventArgs.Empty)
             Dim rows As DataRowCollection = Shown(frm).Rows
             Assert.Equal(2, rows.Count)
             Assert.Equal(1L, rows(0)("机组编号"))
@@ -49,23 +44,23 @@ Public Class StateRecordTests
     <Fact>
     Public Sub QueriesByStateNumberAndDateShowTheMatchingRows()
         Dim frm As Frm_Main = NewForm()
-        Click(frm, "Button14_Click")
+        Raise(frm.Button14, "OnClick", EventArgs.Empty)
         BitData(0) = &H4                          ' 公共警告报警
-        Click(frm, "Button14_Click")
+        Raise(frm.Button14, "OnClick", EventArgs.Empty)
         frm.ComboBox127.SelectedIndex = 2         ' 机组状态：列出六种状态
         Assert.Equal(6, frm.ComboBox128.Items.Count)
         frm.ComboBox128.SelectedIndex = 1
-        Click(frm, "Button12_Click")
+        Raise(frm.Button12, "OnClick", EventArgs.Empty)
         Assert.Equal(1, Shown(frm).Rows.Count)
         Assert.Equal("警告报警", Shown(frm).Rows(0)("运行状态"))
         frm.ComboBox127.SelectedIndex = 0         ' 记录编号：无此号
         frm.ComboBox128.Text = "99"
-        Click(frm, "Button12_Click")
+        Raise(frm.Button12, "OnClick", EventArgs.Empty)
         Assert.Equal(0, Shown(frm).Rows.Count)
         frm.ComboBox127.SelectedIndex = 3         ' 记录时间
         frm.DateTimePicker2.Value = Now.AddHours(-1)
         frm.DateTimePicker3.Value = Now.AddHours(1)
-        Click(frm, "Button12_Click")
+        Raise(frm.Button12, "OnClick", EventArgs.Empty)
         Assert.Equal(2, Shown(frm).Rows.Count)
     End Sub
 
@@ -75,7 +70,7 @@ Public Class StateRecordTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
-        Click(frm, "Button13_Click")
+        Raise(frm.Button13, "OnClick", EventArgs.Empty)
         Return Shown(frm).Rows.Count
     End Function
 
@@ -93,8 +88,8 @@ Public Class StateRecordTests
     <Fact>
     Public Sub PrintWritesTheShownRowsAndOpensStatePrint()
         Dim frm As Frm_Main = NewForm()
-        Click(frm, "Button14_Click")
-        Click(frm, "Button18_Click")
+        Raise(frm.Button14, "OnClick", EventArgs.Empty)
+        Raise(frm.Button18, "OnClick", EventArgs.Empty)
         Dim prn As State_Print = Application.OpenForms.OfType(Of State_Print).Single
         Try
             Dim grid As DataGridView = prn.Controls.OfType(Of DataGridView).Single

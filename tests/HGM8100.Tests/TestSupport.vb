@@ -13,6 +13,11 @@ Friend Module TestSupport
         File.WriteAllText(Path.Combine(Application.StartupPath, "Init.ini"), initIni)
     End Sub
 
+    ' 引发控件自身的事件（OnClick、OnTick、OnLoad 等），经程序用 Handles 接上的处理程序
+    Friend Sub Raise(ByVal obj As Object, ByVal name As String, ByVal e As EventArgs)
+        obj.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(obj, New Object() {e})
+    End Sub
+
     ' 启动程序（不显示窗体）并连到替身控制器，轮询到读出实时数据
     Friend Sub Connect(ByVal ctl As StandInController)
         PrepareStartupPath("模块=" & ctl.Model & vbCrLf & "语言=0" & vbCrLf & "端口=" & ctl.Port & vbCrLf)
