@@ -120,6 +120,7 @@ Partial Public Class Frm_Main
 
     '模块通信地址
     Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.TextChanged
-        Byte.TryParse(ComboBox2.Text, ModAddr)
+        Dim Addr As Byte
+        If Byte.TryParse(ComboBox2.Text, Addr) Then ModAddr = Addr
     End Sub
 End Class

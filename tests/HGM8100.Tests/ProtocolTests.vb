@@ -34,6 +34,19 @@ Public Class ProtocolTests
         End Using
     End Sub
 
+    ' 标题栏的地址框：不是一个字节的文字不改地址
+    <Fact>
+    Public Sub AddressBoxKeepsTheAddressForTextThatIsNoByte()
+        Dim main As Frm_Main = HGM8100.My.MyProject.Forms.Frm_Main
+        main.ComboBox2.Text = "2"
+        main.ComboBox2.Text = "300"
+        Assert.Equal(2, CInt(ModAddr))
+        main.ComboBox2.Text = "x"
+        Assert.Equal(2, CInt(ModAddr))
+        main.ComboBox2.Text = "1"
+        Assert.Equal(1, CInt(ModAddr))
+    End Sub
+
     ' 一对伪终端：程序开 a 端，测试在 b 端扮演设备
     Private Function OpenPtyPair(ByRef dev As IO.Ports.SerialPort) As Process
         Dim a As String = "/tmp/proto_a" & Process.GetCurrentProcess.Id, b As String = "/tmp/proto_b" & Process.GetCurrentProcess.Id
