@@ -92,7 +92,6 @@ Partial Public Class ConfigPanel
         Label620.Text = TabControl14.SelectedIndex + 1
         Label599.Text = TabControl15.SelectedIndex + 1
         ReadValueOutputTime(Val(Label620.Text))
-        TrackBar134_Scroll(TrackBar134, EventArgs.Empty) : TrackBar138_Scroll(TrackBar138, EventArgs.Empty)
         ReadValueOutputCombin(Val(Label599.Text))
         ReadValueOutput()
         LoadOutput = True

@@ -87,6 +87,7 @@ Partial Public Class ConfigPanel
             ' is then left unloaded and the read error message is shown.
             TrackBar134.Value = IndataConfig(556 + CInt([Enum].Parse(GetType(HGM_Config_Output), "自定义时间段配置内容" & outputIndex & "延时输出时间")))
             TrackBar138.Value = IndataConfig(556 + CInt([Enum].Parse(GetType(HGM_Config_Output), "自定义时间段配置内容" & outputIndex & "输出时间")))
+            TrackBar134_Scroll(TrackBar134, EventArgs.Empty) : TrackBar138_Scroll(TrackBar138, EventArgs.Empty)
 
             ' The running position i, not k, picks both the box and the bit. i starts at 0.
             For Each k As CheckBox In KeysArray_c
