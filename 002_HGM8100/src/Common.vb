@@ -225,6 +225,7 @@ Partial Module Common
                 Temp_Unit = 0
                 EngineWatchNum = 4
                 ElectricWatchNum = 12
+                ElectricWatchDispNum = 12
                 EngineDispNum(0) = 27
                 EngineDispNum(1) = 28
                 EngineDispNum(2) = 29
@@ -278,6 +279,7 @@ Partial Module Common
             If ConfigS.Comb_COM.Items.Count > 0 Then
                 ConfigS.Comb_COM.SelectedIndex = ConfigS.Comb_COM.Items.Count - 1
             End If
+            On Error GoTo ErrHandler
         End If
 
         If COM.IsOpen = True Then
@@ -347,6 +349,7 @@ ErrHandler:
             FileClose(m_fileNumber)
         Catch ex As Exception
             FileClose(m_fileNumber)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -472,6 +475,7 @@ ErrHandler:
             Do
 
                 ByteCount = 120
+                RetryNum = 3
                 ' A function 3 read is split into chunks of at most 120 registers. A 227-register
                 ' read at &H7D0 goes out as 120 registers and then 107 registers starting at
                 ' &H7D0+120. Other function codes send DataLeng unchanged in one frame.
@@ -1477,7 +1481,7 @@ Lab_Data_Err:
                     monP2.Label138.Visible = True
                 End If
             Case ConType.HGM8120A, ConType.HGM8120B
-                TempStr = GetConName(ControlType)
+                TempStr = GetConName(num)
                 If configP IsNot Nothing Then
                     With configP
                         '关闭故障类型判断选项
@@ -1718,6 +1722,7 @@ Lab_Data_Err:
     ''' </summary>
     Public Sub HScroll_Flash(ByVal tempHScroll As Control)
         If Not tempHScroll Is Nothing Then
+            If FlashHScroll IsNot Nothing Then FlashHScroll.Visible = True
             FlashHScroll = tempHScroll : Tmr_FlashScroll.Interval = 200
             Tmr_FlashScroll.Tag = 0
             Tmr_FlashScroll.Enabled = True
