@@ -444,7 +444,7 @@ Partial Public Class ConfigPanel
             KK = &H20
             ReplaceWord = &H20
             For II = II + FindLong To 20
-                If ((II + FindLong - 1) Mod 2) = 1 Then
+                If (II Mod 2) = 0 Then
                     Define.IndataConfig(421 + CInt([Enum].Parse(GetType(Mod_ComProtocol.HGM_Config_Input), "开关量输入口" & inputindex & "显示字符串" & J + 1))) = (KK << 8) + FindWord
                     J = J + 1
                     FindWord = &H20

@@ -145,6 +145,15 @@ Public Class ConfigTests
             configP.TextBox24.Text = ""
             configP.ReadValueAll()
             Assert.Equal("1#油压低", configP.TextBox24.Text)
+            ' 字节数为单的标签也以空格补满十个字，前一标签的字不留下
+            configP.TextBox24.Text = "1234567890ABCDEFGHIJ"
+            InvokeWriteValue(configP.TextBox24, 1)
+            configP.TextBox24.Text = "#油"
+            InvokeWriteValue(configP.TextBox24, 1)
+            Assert.True(WriteConfig())
+            ReadConfigAsCase6()
+            configP.ReadValueAll()
+            Assert.Equal("#油", configP.TextBox24.Text)
         End Using
     End Sub
 
