@@ -47,7 +47,7 @@ Partial Public Class ConfigPanel
 
             Case 2
                 Label722.Visible = False
-                ComboBox124.Visible = False
+                ComboBox123.Visible = False
         End Select
     End Sub
 
@@ -357,10 +357,11 @@ Partial Public Class ConfigPanel
     End Sub
 
     Private Sub GroupBox11_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox11.MouseLeave
-        ' Setting Checked here raises no Click, so IndataConfig(74) and Panel48 change only on a
-        ' later click.
+        ' Setting Checked here raises no Click, so its handler is called to update IndataConfig(74)
+        ' and Panel48.
         If CheckBox11.Checked = False And CheckBox10.Checked = False And CheckBox9.Checked = False Then
             CheckBox11.Checked = True
+            CheckBox11_Click(CheckBox11, e)
         End If
 
     End Sub

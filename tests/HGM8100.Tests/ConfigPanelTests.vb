@@ -46,6 +46,19 @@ Public Class ConfigPanelTests
         Assert.Equal(Cuint16(-20), IndataConfig(242))
     End Sub
 
+    ' 转速控制信号方式：三框都不勾时离开该组，勾上的 CheckBox11 即所存的方式（0）
+    <Fact>
+    Public Sub SpeedControlLeftWithNoBoxCheckedStoresTheBoxThatIsChecked()
+        Dim p As ConfigPanel = BuildPanel()
+        p.CheckBox9.Checked = False : p.CheckBox10.Checked = False : p.CheckBox11.Checked = False
+        Raise(p.CheckBox9, "OnClick", EventArgs.Empty)
+        Assert.Equal(1US, IndataConfig(74))
+        Raise(p.CheckBox9, "OnClick", EventArgs.Empty)
+        Raise(p.GroupBox11, "OnMouseLeave", EventArgs.Empty)
+        Assert.True(p.CheckBox11.Checked)
+        Assert.Equal(0US, IndataConfig(74))
+    End Sub
+
     <Fact>
     Public Sub InputTabPicksInputsFourToSix()
         Dim p As ConfigPanel = BuildPanel()
