@@ -388,6 +388,8 @@ Partial Public Class Frm_Main
                     ' with its associated application.
                     excelworkbook.Save()
                     excelworkbook.Close()
+                    excelapp.Quit()
+                    excelsheet = Nothing : excelworkbook = Nothing
                     excelapp = Nothing
                     Process.Start(.FileName)
 
@@ -397,6 +399,9 @@ Partial Public Class Frm_Main
             ' When a lookup or cell write fails after the copy is made, nothing has been saved, so
             ' the chosen file keeps only the template content.
             If Not excelworkbook Is Nothing Then
+                Dim app As Excel.Application = excelworkbook.Application
+                excelworkbook.Close(False)
+                app.Quit()
                 excelworkbook = Nothing
             End If
             excelapp = Nothing

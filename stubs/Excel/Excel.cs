@@ -10,18 +10,36 @@ namespace Microsoft.Office.Interop.Excel
     public interface Application
     {
         Workbooks Workbooks { get; }
+        void Quit();
     }
 
     public class ApplicationClass : Application
     {
-        public Workbooks Workbooks { get; } = new Workbooks();
+        public ApplicationClass()
+        {
+            Workbooks = new Workbooks(this);
+        }
+
+        public Workbooks Workbooks { get; }
+
+        // No process stands behind this stand-in: each workbook is let go by its own Close.
+        public void Quit()
+        {
+        }
     }
 
     public class Workbooks
     {
+        private readonly Application app;
+
+        internal Workbooks(Application app)
+        {
+            this.app = app;
+        }
+
         public Workbook Open(string Filename)
         {
-            return new Workbook(Filename);
+            return new Workbook(app, Filename);
         }
     }
 
@@ -30,8 +48,11 @@ namespace Microsoft.Office.Interop.Excel
         private readonly string path;
         private HSSFWorkbook book;
 
-        internal Workbook(string path)
+        public Application Application { get; }
+
+        internal Workbook(Application app, string path)
         {
+            Application = app;
             this.path = path;
             using (FileStream fs = File.OpenRead(path)) book = new HSSFWorkbook(fs);
         }
@@ -47,7 +68,8 @@ namespace Microsoft.Office.Interop.Excel
             using (FileStream fs = File.Create(path)) book.Write(fs);
         }
 
-        public void Close()
+        // Changes not saved before are dropped (the callers save first or pass SaveChanges False).
+        public void Close(bool SaveChanges = false)
         {
             book.Close();
             book = null;
