@@ -1597,7 +1597,7 @@ Module Initial_Value
         Define.GetName(i + 1) = "发电机极数"
         Define.GetName(i + 2) = "发电额定电压(V)"
         Define.GetName(i + 3) = "带载电压(%)"
-        Define.GetName(i + 4) = "发电额定频率(Hz)"
+        Define.GetName(i + 4) = "发电额定频率(0.1Hz)"
         Define.GetName(i + 5) = "带载频率(%)"
         Define.GetName(i + 6) = "电压互感器使能"
         Define.GetName(i + 7) = "电压互感器初级电压(V)"
