@@ -1028,7 +1028,7 @@ Module MainWork
         ' or any exception returns False. Words already written stay written.
         Try
 
-            Dim i As UShort
+            Dim i As Integer
             Dim writeaddr As UInt16
             Dim Flag_WriteSync As Boolean = False
             Dim suc As Boolean = False
@@ -1238,9 +1238,11 @@ Module MainWork
             If Define.Connect_ConType = Define.ConType.HGM8110A Or Define.Connect_ConType = Define.ConType.HGM8120A Then
                 For i = 0 To 99
                     If Define.Indataconfig_SensorWord(i) <> Define.Modconfig_SensorWord(i) Then
-                        ' Sensor words for 8110A and 8120A go to 25000 + i. A failed write here is
-                        ' not reported and does not change the result.
-                        ReadWriteData(0, 6, 25000 + i, Define.Indataconfig_SensorWord(i), 0)
+                        ' Sensor words for 8110A and 8120A go to 25000 + i. A failed write here
+                        ' ends the write and returns False.
+                        If ReadWriteData(0, 6, 25000 + i, Define.Indataconfig_SensorWord(i), 0) = False Then
+                            Exit Function
+                        End If
                     End If
                 Next
             End If
