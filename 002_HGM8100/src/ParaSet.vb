@@ -208,7 +208,6 @@ Module ParaSet
     ''' converted to Integer, 0 to 6, therefore selects the right name.
     ''' </summary>
     Public Week_C() As String = {"星期日", "星期一", "星期二", "星期三", "星期四", "星期五", "星期六"}
-    Public Input_C() As String = Input_C8150
     ''' <summary>
     ''' The prefix equals the index, 00 to 60, for 61 entries. A number does not always mean the
     ''' same function in Input_C8100. For example, 19 is 下垂使能 here but 保留 there, and 15 and 16 are
@@ -275,6 +274,7 @@ Module ParaSet
                                       "58 保留", _
                                       "59 保留", _
                                       "60 保留"}
+    Public Input_C() As String = Input_C8150
     ''' <summary>
     ''' 51 entries, 00 to 50, with the prefix equal to the index. Shared numbers mostly keep the
     ''' Input_C8150 function, but single positions differ, such as 05 灯测试 and 45 and 46 模拟市电. An
@@ -331,7 +331,6 @@ Module ParaSet
                                       "48 选择配置2有效", _
                                       "49 选择配置3有效", _
                                       "50 保留"}
-    Public Output_C() As String = Output_C8150
     ''' <summary>
     ''' 240 entries whose three-digit prefix equals the index, 000 to 239. Entries 001 to 006 are
     ''' timed outputs 1 to 6 and 007 to 012 are combined outputs 1 to 6, so output n is index n or n
@@ -579,6 +578,7 @@ Module ParaSet
                                          "237 保留", _
                                          "238 保留", _
                                          "239 保留"}
+    Public Output_C() As String = Output_C8150
     ''' <summary>
     ''' Same 240 positions as Output_C8150, but only input ports 1 to 6 have entries (069 to 074),
     ''' and 075 to 077 are reserved. Entries 150 to 157 cover two programmable sensors with four
