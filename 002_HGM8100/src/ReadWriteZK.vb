@@ -137,7 +137,7 @@ Module ReadWriteZK
                 Z = Z + 1
                 ' Each character is stored once across StrWord and OtherStrWord. Label characters
                 ' are also kept unique in LabelStrWord.
-                If InStr(StrWord, ZiKu, CompareMethod.Text) = 0 And InStr(OtherStrWord, ZiKu, CompareMethod.Text) = 0 Then
+                If InStr(StrWord, ZiKu, CompareMethod.Binary) = 0 And InStr(OtherStrWord, ZiKu, CompareMethod.Binary) = 0 Then
                     If LabelStr = False Then
                         OtherStrWord = OtherStrWord & ZiKu
                         ' Adding 65536 forces five hex digits, and Mid keeps the low four, e.g.
@@ -160,12 +160,12 @@ Module ReadWriteZK
             End If
 JumpHere:           '数据表里没有的字
             If LabelStr = False Then
-                If InStr(StrWord, ZiKu, CompareMethod.Text) > 0 Then
+                If InStr(StrWord, ZiKu, CompareMethod.Binary) > 0 Then
                     ' Characters in the table become codes from 64000 (&HFA00) by 0-based
                     ' position, and OtherStrWord continues after StrWord.
-                    MenuString = MenuString & Hex(InStr(StrWord, ZiKu, CompareMethod.Text) + 64000 - 1)
-                ElseIf InStr(OtherStrWord, ZiKu, CompareMethod.Text) > 0 Then
-                    MenuString = MenuString & Hex(InStr(OtherStrWord, ZiKu, CompareMethod.Text) + 64000 + Len(StrWord) - 1)
+                    MenuString = MenuString & Hex(InStr(StrWord, ZiKu, CompareMethod.Binary) + 64000 - 1)
+                ElseIf InStr(OtherStrWord, ZiKu, CompareMethod.Binary) > 0 Then
+                    MenuString = MenuString & Hex(InStr(OtherStrWord, ZiKu, CompareMethod.Binary) + 64000 + Len(StrWord) - 1)
                 Else
                     MenuString = MenuString & Hex(Asc(ZiKu))
                 End If
