@@ -490,6 +490,7 @@ Partial Public Class Frm_Main
       Next
       excelworkbook.Save()
       excelworkbook.Close()
+      excelapp.Quit()
       excelapp = Nothing
       Dim frm As New State_Print
       frm.Show(Me)
