@@ -25,10 +25,9 @@ Partial Public Class Frm_Main
                     ' Only the copy is filled and saved, so the template in the startup folder
                     ' stays blank for the next export.
                     FileCopy(Application.StartupPath & "\Config_Print_Mod.xls", .FileName)
-                    Dim excelapp As Excel.Application
                     excelapp = New Excel.ApplicationClass
-                    ' excelworkbook and excelsheet are form-level fields, so the Catch block below
-                    ' can reach them.
+                    ' excelapp, excelworkbook and excelsheet are form-level fields, so the Catch
+                    ' block below can reach them.
                     excelworkbook = excelapp.Workbooks.Open(.FileName)
                     excelsheet = excelworkbook.Sheets(1)
                     ' Enable flags are indexes into this array: 0 shows "不使能" and 1 shows "使能".
@@ -399,9 +398,8 @@ Partial Public Class Frm_Main
             ' When a lookup or cell write fails after the copy is made, nothing has been saved, so
             ' the chosen file keeps only the template content.
             If Not excelworkbook Is Nothing Then
-                Dim app As Excel.Application = excelworkbook.Application
                 excelworkbook.Close(False)
-                app.Quit()
+                excelapp.Quit()
                 excelworkbook = Nothing
             End If
             excelapp = Nothing

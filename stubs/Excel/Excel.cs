@@ -15,12 +15,7 @@ namespace Microsoft.Office.Interop.Excel
 
     public class ApplicationClass : Application
     {
-        public ApplicationClass()
-        {
-            Workbooks = new Workbooks(this);
-        }
-
-        public Workbooks Workbooks { get; }
+        public Workbooks Workbooks { get; } = new Workbooks();
 
         // No process stands behind this stand-in: each workbook is let go by its own Close.
         public void Quit()
@@ -30,16 +25,9 @@ namespace Microsoft.Office.Interop.Excel
 
     public class Workbooks
     {
-        private readonly Application app;
-
-        internal Workbooks(Application app)
-        {
-            this.app = app;
-        }
-
         public Workbook Open(string Filename)
         {
-            return new Workbook(app, Filename);
+            return new Workbook(Filename);
         }
     }
 
@@ -48,11 +36,8 @@ namespace Microsoft.Office.Interop.Excel
         private readonly string path;
         private HSSFWorkbook book;
 
-        public Application Application { get; }
-
-        internal Workbook(Application app, string path)
+        internal Workbook(string path)
         {
-            Application = app;
             this.path = path;
             using (FileStream fs = File.OpenRead(path)) book = new HSSFWorkbook(fs);
         }
