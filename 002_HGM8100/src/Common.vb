@@ -465,7 +465,6 @@ ErrHandler:
         ReadWriteData = False
         Ofset = 0
         StartAdd = 0
-        RetryNum = 3
         DataStart = 3
         InDataStartAdd = 0
         TotalLeng = DataLeng
