@@ -196,11 +196,11 @@ Partial Public Class Frm_Main
                             ' WuGong×PF×1000/(YouGong×√(1−PF²)); e.g. WuGong 300, YouGong 500,
                             ' slider 800 → 800 (80.0%, 400 kW, 300 kVar). The result must lie
                             ' between the slider's Minimum and Maximum or the assignment throws.
-                            HScrollBar16.Value = CInt(WuGong * HScrollBar15.Value * 1000 / (YouGong * Math.Sqrt(1000000 - (HScrollBar15.Value * HScrollBar15.Value))))
+                            HScrollBar16.Value = CInt(WuGong * HScrollBar15.Value * 1000.0 / (YouGong * Math.Sqrt(1000000 - (HScrollBar15.Value * HScrollBar15.Value))))
                         ElseIf HScrollBar16.Value < 0 Then
                             ' Keeps the sign of a negative active setting, which is possible only
                             ' in master/standby, where Minimum is -1000.
-                            HScrollBar16.Value = -CInt(WuGong * HScrollBar15.Value * 1000 / (YouGong * Math.Sqrt(1000000 - (HScrollBar15.Value * HScrollBar15.Value))))
+                            HScrollBar16.Value = -CInt(WuGong * HScrollBar15.Value * 1000.0 / (YouGong * Math.Sqrt(1000000 - (HScrollBar15.Value * HScrollBar15.Value))))
                         End If
                     End If
                     If (HScrollBar16.Value * YouGong) ^ 2 / (HScrollBar16.Value / 1000) ^ 2 - (HScrollBar16.Value * YouGong) ^ 2 <> 0 And HScrollBar15.Value / 1000 <> 0 Then ModWb = Math.Sqrt((HScrollBar16.Value * YouGong / 1000) ^ 2 / (HScrollBar15.Value / 1000) ^ 2 - (HScrollBar16.Value * YouGong / 1000) ^ 2)
@@ -249,7 +249,7 @@ Partial Public Class Frm_Main
                         H7Value = CInt(ModWb / ModConfig(734) * 1000) / 1000
                     ElseIf ModWb / ModConfig(734) * 100 > 100 Then
                         If ModConfig(733) <> 0 And HScrollBar15.Value <> 100 Then
-                            HScrollBar16.Value = CInt(ModConfig(734) * HScrollBar15.Value * 1000 / (ModConfig(733) * Math.Sqrt(1000000 - HScrollBar15.Value * HScrollBar15.Value)))
+                            HScrollBar16.Value = CInt(ModConfig(734) * HScrollBar15.Value * 1000.0 / (ModConfig(733) * Math.Sqrt(1000000 - HScrollBar15.Value * HScrollBar15.Value)))
                         End If
                         If ModWb <= ModConfig(734) Then
                             If (HScrollBar16.Value * ModConfig(733)) ^ 2 / (HScrollBar15.Value / 100) ^ 2 - (HScrollBar16.Value * ModConfig(733)) ^ 2 <> 0 And HScrollBar15.Value / 100 <> 0 Then ModWb = Math.Sqrt((HScrollBar16.Value * ModConfig(733) / 1000) ^ 2 / (HScrollBar15.Value / 1000) ^ 2 - (HScrollBar16.Value * ModConfig(733) / 1000) ^ 2)
@@ -341,8 +341,8 @@ Partial Public Class Frm_Main
                 ElseIf ModWb / ModWg * 100 > 100 Then
                     If ModMgYg <> 0 And HScrollBar15.Value <> 100 Then
                         ' This assignment raises HScrollBar16_ValueChanged before the rest of this
-                        ' handler runs.
-                        HScrollBar16.Value = CInt(ModWg * HScrollBar15.Value * 1000 / (ModMgYg * Math.Sqrt(1000000 - HScrollBar15.Value * HScrollBar15.Value)))
+                        ' handler runs. A negative master/standby setting keeps its sign, as in CommanSub.
+                        HScrollBar16.Value = Math.Sign(HScrollBar16.Value) * CInt(ModWg * HScrollBar15.Value * 1000.0 / (ModMgYg * Math.Sqrt(1000000 - HScrollBar15.Value * HScrollBar15.Value)))
                     End If
                     If ModWb <= ModWg Then
                         If (HScrollBar16.Value * ModMgYg) ^ 2 / (HScrollBar15.Value / 100) ^ 2 - (HScrollBar16.Value * ModMgYg) ^ 2 <> 0 And HScrollBar15.Value / 100 <> 0 Then ModWb = Math.Sqrt((HScrollBar16.Value * ModMgYg / 1000) ^ 2 / (HScrollBar15.Value / 1000) ^ 2 - (HScrollBar16.Value * ModMgYg / 1000) ^ 2)

@@ -128,21 +128,46 @@ Public Class ParameterTests
         End Using
     End Sub
 
+    ' 进入负载设定页：第3步读入4300起的值，TmrSyn装入滑块
+    Private Shared Sub LoadSetPointPage()
+        Timer_Num = 7
+        HGM_Main()
+        Raise(F.TabControl3, "OnClick", EventArgs.Empty)
+        F.TmrSyn.Enabled = False
+        Raise(F.TmrSyn, "OnTick", EventArgs.Empty)
+    End Sub
+
     ' 负载设定页：装入后SyncLoadFlag置位，滑块改变存入IndataConfig，Button9写4340
     <Fact>
     Public Sub LoadSetPointButtonWrites4340()
         Using ctl As StandInController = Open()
-            Timer_Num = 7
-            HGM_Main()
-            Raise(F.TabControl3, "OnClick", EventArgs.Empty)
-            F.TmrSyn.Enabled = False
-            Raise(F.TmrSyn, "OnTick", EventArgs.Empty)
+            LoadSetPointPage()
             Assert.True(F.SyncLoadFlag)
             F.HScrollBar14.Value = 800
             WriteAndPoll(F.Button9)
             Assert.Equal(800, CInt(JZCSData(40)))
             Raise(F.TmrSyn, "OnTick", EventArgs.Empty)
             Assert.Equal(Format(80, "0.0") & "%", F.Label66.Text)
+        End Using
+    End Sub
+
+    ' 进相时无功超出额定：有功滑块拉回到额定无功处；主备机的负值保持符号，额定无功上千也不溢出
+    <Fact>
+    Public Sub LeadingLoadPullsTheActiveSliderBackToRatedReactivePower()
+        Using ctl As StandInController = Open()
+            LoadSetPointPage()
+            ModConfig(733) = 5000 : ModConfig(734) = 3000 : ModConfig(736) = 5000 : ModConfig(737) = 3000
+            F.ComboBox1.SelectedIndex = 1
+            F.RadioButton4.Checked = True
+            F.HScrollBar15.Value = 900
+            F.HScrollBar16.Value = -1000
+            F.HScrollBar15.Value = 800
+            Assert.Equal(-800, F.HScrollBar16.Value)
+            F.HScrollBar16.Value = 1000
+            Assert.Equal(800, F.HScrollBar16.Value)
+            F.ComboBox1.SelectedIndex = 0
+            F.HScrollBar16.Value = 1000
+            Assert.Equal(800, F.HScrollBar16.Value)
         End Using
     End Sub
 End Class
